@@ -1,0 +1,317 @@
+Imports System.Math
+Imports TellaLix.DemoBoards.DC1674AA.D4155
+
+
+''' <summary>
+''' Dialog that edits three resistor values in kΩ. Accepted entries are written to D4155, and the
+''' main window's current readouts are refreshed.
+''' </summary>
+Public Class ManageResistors
+
+    ''' <summary>
+    ''' Only digits and '.' are accepted, so '-', ',', 'e' and spaces are reported as invalid
+    ''' characters. The number of dots is not checked: Val stops at the second dot, so "1.2.3" is
+    ''' read as 1.2.
+    ''' </summary>
+    Private Const Numbers As String = "0123456789."
+    ''' <summary>
+    ''' The range is inclusive, because the checks below use &lt; and &gt;: 0 and 5 are both
+    ''' accepted.
+    ''' </summary>
+    Private Const Minrclprog1 As Integer = 0
+    Private Const Maxrclprog1 As Integer = 5
+    Private oldrclprog1 As String
+    Private Const Minrclprog2 As Integer = 0
+    Private Const Maxrclprog2 As Integer = 5
+    Private oldrclprog2 As String
+    Private Const Minrprog As Integer = 0
+    Private Const Maxrprog As Integer = 5
+    Private oldrprog As String
+    Private ResistorsChanged As Boolean
+
+
+    Private Sub ManageResistors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Cleared on load, so the main window's current readouts are refreshed only after a value
+        ' changes in this session.
+        ResistorsChanged = False
+
+        TextBox1.Text = D4155.Rclprog1.ToString()
+        TextBox2.Text = D4155.Rclprog2.ToString()
+        TextBox3.Text = D4155.Rprog.ToString()
+        ' These are the texts as formatted by ToString, and the later checks compare text, not
+        ' numbers. Retyping the same value as "1.210" still counts as a change and is checked
+        ' again.
+        oldrclprog1 = TextBox1.Text
+        oldrclprog2 = TextBox2.Text
+        oldrprog = TextBox3.Text
+
+    End Sub
+
+    Private Sub buttonRclprog1Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonRclprog1Default.Click
+        ' The value is stored at once, before OK or Apply, and the flag makes the next OK or Apply
+        ' refresh the main window. The baseline is not updated, so OK or Apply checks "1.21" again
+        ' as a changed entry.
+        D4155.Rclprog1 = 1.21F
+        TextBox1.Text = (1.21F).ToString
+        ResistorsChanged = True
+
+    End Sub
+
+    Private Sub ButtonRclprog2Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRclprog2Default.Click
+        D4155.Rclprog2 = 1.21F
+        TextBox2.Text = (1.21F).ToString
+        ResistorsChanged = True
+
+
+    End Sub
+
+    Private Sub ButtonRprogDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRprogDefault.Click
+        D4155.Rprog = 0.499F
+        TextBox3.Text = (0.499F).ToString
+        ResistorsChanged = True
+    End Sub
+    '-----------------------------------------------------------------------------------------------------------------------------
+    '-----------------------------------------------------------------------------------------------------------------------------
+    'this routine checks the stringtocheck against a string variable  and returns the invalid character position
+    'it uses the complete input string from TextBox1 and not only a substring, that is why strings start at index = 1
+    Private Function CheckNumber(ByVal InputString As String, ByVal Checkstring As String) As Integer
+        ' i is read after the loop: a VB For loop that runs to the end leaves i at Len + 1, and
+        ' Exit For leaves it at the 1-based position of the first character not in Checkstring.
+        Dim i As Integer = 1
+        Dim j As Integer = 1
+        Dim ValidNumber As Boolean
+        Dim k As Integer = 1
+
+        '-----------------------------------Check all input digits
+        For i = 1 To Len(InputString)
+            ValidNumber = False
+            For j = 1 To Len(Checkstring)
+
+                If (Mid(InputString, i, 1) = Mid(Checkstring, j, 1)) Then
+                    ValidNumber = True
+                    Exit For
+                End If
+
+            Next j
+            If Not (ValidNumber) Then 'character not found --> exit for statement
+                Exit For
+            End If
+        Next i
+
+        '-----------------------------------No invalid character found
+        If (i = Len(InputString) + 1) Then
+            ' All characters were valid, so 0 is returned. An empty string also gives 0, because
+            ' the loop never runs and i stays at 1 = Len("") + 1.
+            i = 0
+        End If
+
+        CheckNumber = i
+    End Function
+
+
+    'function to check which values were changed and if the input is valid
+    Private Sub buttonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonOK.Click
+
+        Dim tmp As Integer = 0
+
+        If Not (TextBox1.Text = oldrclprog1) Then
+            ' The result is 0 when every character is valid; otherwise it is the 1-based position
+            ' of the first invalid one.
+            tmp = CheckNumber(TextBox1.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox1.Focus()
+                TextBox1.SelectionLength = 1
+                TextBox1.SelectionStart = tmp
+                ' Mid is 1-based, so tmp picks the offending character directly. Example: for
+                ' "1a5", tmp = 2 and the message shows 'a'.
+                MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox1.Text) < Minrclprog1) Then
+                TextBox1.Text = (Minrclprog1).ToString
+                TextBox1.Focus()
+            ElseIf (Val(TextBox1.Text) > Maxrclprog1) Then
+                ' Only the text is clamped here. D4155 keeps its previous value on this click.
+                TextBox1.Text = (Maxrclprog1).ToString
+                TextBox1.Focus()
+            Else  'if no problem occurs
+                ' Val returns a Double, and CSng narrows it to the Single stored for the board.
+                D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+                ResistorsChanged = True
+            End If
+        End If
+
+        '-----------------------------------------------
+        '-----------------------------------------------
+        If Not (TextBox2.Text = oldrclprog2) Then
+            tmp = CheckNumber(TextBox2.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox2.Focus()
+                TextBox2.SelectionLength = 1
+                TextBox2.SelectionStart = tmp
+                MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
+                TextBox2.Text = (Minrclprog2).ToString
+                TextBox2.Focus()
+            ElseIf (Val(TextBox2.Text) > Maxrclprog2) Then
+                TextBox2.Text = (Maxrclprog2).ToString
+                TextBox2.Focus()
+            Else  'if no problem occurs
+                D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+                ResistorsChanged = True
+            End If
+        End If
+        '-----------------------------------------------
+        '-----------------------------------------------
+        If Not (TextBox3.Text = oldrprog) Then
+            tmp = CheckNumber(TextBox3.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox3.Focus()
+                TextBox3.SelectionLength = 1
+                TextBox3.SelectionStart = tmp
+                MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox3.Text) < Minrprog) Then
+                TextBox3.Text = (Minrprog).ToString
+                TextBox3.Focus()
+            ElseIf (Val(TextBox3.Text) > Maxrprog) Then
+                TextBox3.Text = (Maxrprog).ToString
+                TextBox3.Focus()
+            Else  'if no problem occurs
+                D4155.Rprog = CSng(Val(TextBox3.Text))
+                ResistorsChanged = True
+            End If
+        End If
+
+        ' The baselines take whatever the boxes now show, including clamped text, so a later Apply
+        ' only checks boxes edited after this point.
+        oldrclprog1 = TextBox1.Text
+        oldrclprog2 = TextBox2.Text
+        oldrprog = TextBox3.Text
+
+        If ResistorsChanged Then
+            ' The readouts are refreshed only when at least one value was actually stored.
+            DC1674AA.D4155.updatecurrentlabels()
+        End If
+        '--------------------reset change state
+        ResistorsChanged = False
+        Me.Close()
+    End Sub
+
+    'reset the old values (until the last apply button was clicked)
+    Private Sub buttonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonCancel.Click
+
+        ' A default button writes D4155 and the box together, so this comparison finds no
+        ' difference and the default is kept after Cancel.
+        If D4155.Rclprog1 <> Val(TextBox1.Text) Then
+            TextBox1.Text = oldrclprog1
+            D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+        ElseIf D4155.Rclprog2 <> Val(TextBox2.Text) Then
+            TextBox2.Text = oldrclprog2
+            D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+        ElseIf D4155.Rprog <> Val(TextBox3.Text) Then
+            TextBox3.Text = oldrprog
+            D4155.Rprog = CSng(Val(TextBox3.Text))
+        End If
+
+        '--------------------reset change state
+        ResistorsChanged = False
+
+        Me.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Same checks as OK, but the dialog stays open and the new texts become the values that Cancel
+    ''' restores.
+    ''' </summary>
+    Private Sub buttonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonApply.Click
+
+        Dim tmp As Integer = 0
+        '-----------------------------------------------
+        '-----------------------------------------------
+        If Not (TextBox1.Text = oldrclprog1) Then
+            tmp = CheckNumber(TextBox1.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox1.Focus()
+                TextBox1.SelectionLength = 1
+                TextBox1.SelectionStart = tmp
+                MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox1.Text) < Minrclprog1) Then
+                TextBox1.Text = (Minrclprog1).ToString
+                TextBox1.Focus()
+            ElseIf (Val(TextBox1.Text) > Maxrclprog1) Then
+                TextBox1.Text = (Maxrclprog1).ToString
+                TextBox1.Focus()
+            Else  'if no problem occurs
+                D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+                ResistorsChanged = True
+            End If
+        End If
+        '-----------------------------------------------
+        '-----------------------------------------------
+        If Not (TextBox2.Text = oldrclprog2) Then
+            tmp = CheckNumber(TextBox2.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox2.Focus()
+                TextBox2.SelectionLength = 1
+                TextBox2.SelectionStart = tmp
+                MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
+                TextBox2.Text = (Minrclprog2).ToString
+                TextBox2.Focus()
+            ElseIf (Val(TextBox2.Text) > Maxrclprog2) Then
+                TextBox2.Text = (Maxrclprog2).ToString
+                TextBox2.Focus()
+            Else  'if no problem occurs
+                D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+                ResistorsChanged = True
+            End If
+        End If
+        '-----------------------------------------------
+        '-----------------------------------------------
+        If Not (TextBox3.Text = oldrprog) Then
+            tmp = CheckNumber(TextBox3.Text, Numbers)
+            '--------------------input string contains invalid characters
+            If (0 <> tmp) Then
+                TextBox3.Focus()
+                TextBox3.SelectionLength = 1
+                TextBox3.SelectionStart = tmp
+                MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                '--------------------input string too small
+            ElseIf (Val(TextBox3.Text) < Minrprog) Then
+                TextBox3.Text = (Minrprog).ToString
+                TextBox3.Focus()
+            ElseIf (Val(TextBox3.Text) > Maxrprog) Then
+                TextBox3.Text = (Maxrprog).ToString
+                TextBox3.Focus()
+            Else  'if no problem occurs
+                D4155.Rprog = CSng(Val(TextBox3.Text))
+                ResistorsChanged = True
+            End If
+        End If
+
+        If ResistorsChanged Then
+            DC1674AA.D4155.updatecurrentlabels()
+        End If
+
+        oldrclprog1 = TextBox1.Text
+        oldrclprog2 = TextBox2.Text
+        oldrprog = TextBox3.Text
+
+        '--------------------reset change state
+        ResistorsChanged = False
+    End Sub
+
+    Private Sub ManageResistors_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+
+    End Sub
+
+End Class
