@@ -487,13 +487,13 @@ Partial Public Class D4155
     ''' Sets InterruptFlag, which Updateknobs uses to decide whether to hold the charger status.
     ''' </summary>
     Private Sub ReadIRQb() 'reads the interrupt register without changing the master index
-        FTDIsend("MX")
-        FTDIsend("sSC1Rp")
-        FTDIreceive(2)
+        DC590B.FTDIsend("MX")
+        DC590B.FTDIsend("sSC1Rp")
+        DC590B.FTDIreceive(2)
         Dim TempByte As Byte
         ' Only the first two characters of the reply are parsed as a hex byte.
-        TempByte = Val("&H" & Strings.Left(strReadBuffer, 2))
-        FTDIsend("MI")
+        TempByte = Val("&H" & Strings.Left(DC590B.strReadBuffer, 2))
+        DC590B.FTDIsend("MI")
         ' Bit 3 is active low: a cleared bit means an interrupt is pending.
         If (TempByte And 8) = 0 Then
             InterruptFlag.Text = "Interrupt Pending"
@@ -509,17 +509,17 @@ Partial Public Class D4155
     Private Sub TestDC590BStatus()
 
         'no DC590B board can be found
-        If FTDIreceive(0) = "Read failed" Then
+        If DC590B.FTDIreceive(0) = "Read failed" Then
             ' End stops the application at once.
             MsgBox("I/O error: DC590 board not responding", MsgBoxStyle.OkOnly, "Error!")
             End
 
             'DC590B responds but finds no OBDEREN4155
-        ElseIf Strings.Left(strReadBuffer, 1) = "X" Then
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "X" Then
             MsgBox("OBDEREN4155 demo board not found!", , "Error!")
 
             'DC590B responds but gets no ACK
-        ElseIf Strings.Left(strReadBuffer, 1) = "N" Then
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
             MsgBox("OBDEREN4155 demo board did not ACK!" + vbCrLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
         End If
 
