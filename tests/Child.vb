@@ -1,0 +1,4 @@
+Module Child
+    Sub Main(args As String())
+    End Sub
+End Module
