@@ -6,7 +6,7 @@
  *
  * Commands: s start, p stop, S and two hex digits sends a byte (the first after s is the
  * address), Q and R read one byte and answer two upper-case hex digits, M and a letter picks a
- * mode. An address nobody acknowledges answers N.
+ * mode. An address nobody acknowledges answers N, and the rest of its transaction is ignored.
  * On the bus: an I/O expander at C0/C1 with two bytes, read and written in turn from the first
  * (bit 3 of the first is the charger's IRQ line, low while pending), and the charger at 12/13
  * with registers 0 to 6 (the first byte written sets the register pointer, further bytes write
@@ -92,18 +92,16 @@ static void send_byte(handle_t *h, unsigned char byte)
         expect_address = 0;
         reading = byte & 1;
         gpio_index = data_count = 0;
-        if ((byte & 0xFE) == 0xC0)
+        if ((byte & 0xFE) == 0xC0) {
             device = EXPANDER;
-        else if ((byte & 0xFE) == 0x12 && !nack)
+        } else if ((byte & 0xFE) == 0x12 && !nack) {
             device = CHARGER;
-        else
+        } else {
             device = NONE;
-        if (device == NONE)
             answer(h, "N");
+        }
+    } else if (device == NONE || reading) {
         return;
-    }
-    if (device == NONE || reading) {
-        answer(h, "N");
     } else if (device == EXPANDER) {
         gpio[gpio_index] = byte;
         gpio_index = (gpio_index + 1) % 2;
@@ -120,7 +118,7 @@ static void send_byte(handle_t *h, unsigned char byte)
 
 static void read_byte(handle_t *h)
 {
-    unsigned char byte = 0xFF; /* nothing drives the bus */
+    unsigned char byte = 0xFF; /* a device addressed for writing does not drive the bus */
     char text[3];
     if (device == EXPANDER && reading) {
         byte = gpio[gpio_index];
@@ -157,7 +155,7 @@ static void run(handle_t *h, const char *command, int length)
             i += 2;
             if (sscanf(digits, "%2x", &value) == 1)
                 send_byte(h, (unsigned char)value);
-        } else if (c == 'Q' || c == 'R') {
+        } else if ((c == 'Q' || c == 'R') && device != NONE) {
             read_byte(h);
         }
     }

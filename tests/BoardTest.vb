@@ -68,7 +68,7 @@ Public MustInherit Class BoardTest
     ''' Runs the action, which opens modal windows; each step then runs on a timer tick, in turn,
     ''' against the window opened last.
     ''' </summary>
-    Protected Shared Sub Answering(action As Action, ParamArray steps As Action(Of Form)())
+    Friend Shared Sub Answering(action As Action, ParamArray steps As Action(Of Form)())
         Dim queue As New Queue(Of Action(Of Form))(steps)
         Using timer As New Timer With {.Interval = 300}
             AddHandler timer.Tick, Sub()
@@ -81,11 +81,11 @@ Public MustInherit Class BoardTest
     End Sub
 
     ''' <summary> The text of a message box. </summary>
-    Protected Shared Function Message(box As Form) As String
+    Friend Shared Function Message(box As Form) As String
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
     End Function
 
-    Protected Shared Sub Press(box As Form, button As String)
+    Friend Shared Sub Press(box As Form, button As String)
         box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
     End Sub
 
