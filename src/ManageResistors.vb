@@ -122,7 +122,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox1.Focus()
                 TextBox1.SelectionLength = 1
-                TextBox1.SelectionStart = tmp
+                TextBox1.SelectionStart = tmp - 1
                 ' Mid is 1-based, so tmp picks the offending character directly. Example: for
                 ' "1a5", tmp = 2 and the message shows 'a'.
                 MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
@@ -149,7 +149,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox2.Focus()
                 TextBox2.SelectionLength = 1
-                TextBox2.SelectionStart = tmp
+                TextBox2.SelectionStart = tmp - 1
                 MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
@@ -171,7 +171,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox3.Focus()
                 TextBox3.SelectionLength = 1
-                TextBox3.SelectionStart = tmp
+                TextBox3.SelectionStart = tmp - 1
                 MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox3.Text) < Minrprog) Then
@@ -239,7 +239,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox1.Focus()
                 TextBox1.SelectionLength = 1
-                TextBox1.SelectionStart = tmp
+                TextBox1.SelectionStart = tmp - 1
                 MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox1.Text) < Minrclprog1) Then
@@ -261,7 +261,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox2.Focus()
                 TextBox2.SelectionLength = 1
-                TextBox2.SelectionStart = tmp
+                TextBox2.SelectionStart = tmp - 1
                 MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
@@ -283,7 +283,7 @@ Public Class ManageResistors
             If (0 <> tmp) Then
                 TextBox3.Focus()
                 TextBox3.SelectionLength = 1
-                TextBox3.SelectionStart = tmp
+                TextBox3.SelectionStart = tmp - 1
                 MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox3.Text) < Minrprog) Then
