@@ -66,17 +66,31 @@ Public MustInherit Class BoardTest
 
     ''' <summary>
     ''' Runs the action, which opens modal windows; each step then runs on a timer tick, in turn,
-    ''' against the window opened last.
+    ''' against the window opened last. Mono's timer does not tick while its own handler runs, so
+    ''' the next step's timer starts before a step that may open a modal window. The windows that
+    ''' closed are disposed while the main window lives, as Mono fails to finalize them later.
     ''' </summary>
     Friend Shared Sub Answering(action As Action, ParamArray steps As Action(Of Form)())
         Dim queue As New Queue(Of Action(Of Form))(steps)
-        Using timer As New Timer With {.Interval = 300}
-            AddHandler timer.Tick, Sub()
-                                       If queue.Count > 0 Then queue.Dequeue()(Application.OpenForms(Application.OpenForms.Count - 1))
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
+        Dim seen As New List(Of Form)
+        Dim timer As Timer = Nothing
+        Dim arm As Action = Nothing
+        arm = Sub()
+                  timer = New Timer With {.Interval = 300}
+                  AddHandler timer.Tick, Sub(sender, e)
+                                             CType(sender, Timer).Dispose()
+                                             If queue.Count = 0 Then Return
+                                             Dim answer As Action(Of Form) = queue.Dequeue()
+                                             arm()
+                                             seen.Add(Application.OpenForms(Application.OpenForms.Count - 1))
+                                             answer(seen.Last())
+                                         End Sub
+                  timer.Start()
+              End Sub
+        arm()
+        action()
+        timer.Dispose()
+        seen.Where(Function(f) Not f.Visible).ToList().ForEach(Sub(f) f.Dispose())
         Assert.Empty(queue)
     End Sub
 
