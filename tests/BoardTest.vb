@@ -104,7 +104,7 @@ Public MustInherit Class BoardTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Main.Visible Then Main.Close()
+        Application.OpenForms.OfType(Of D4155)().ToList().ForEach(Sub(f) f.Close())
         Main = Nothing
         IO.File.Delete("OBDEREN4155Data.dat")
     End Sub

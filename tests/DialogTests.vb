@@ -14,8 +14,10 @@ Public Class DialogTests
         Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing, betaAfterClamp As Integer, defaultText As String = Nothing
         Answering(Sub() form.buttonManageBeta.PerformClick(),
                   Sub(dialog)
-                      Open(Of ManageBeta).textboxbeta.Text = "4a00"
-                      Open(Of ManageBeta).buttonApply.PerformClick()
+                      With DirectCast(dialog, ManageBeta)
+                          .textboxbeta.Text = "4a00"
+                          .buttonApply.PerformClick()
+                      End With
                   End Sub,
                   Sub(box)
                       warning = Message(box)
@@ -23,14 +25,16 @@ Public Class DialogTests
                       Press(box, "OK")
                   End Sub,
                   Sub(dialog)
-                      Open(Of ManageBeta).textboxbeta.Text = "9000"
-                      Open(Of ManageBeta).buttonApply.PerformClick()
-                      clamped = Open(Of ManageBeta).textboxbeta.Text
-                      betaAfterClamp = form.beta
-                      Open(Of ManageBeta).buttonSetDefault.PerformClick()
-                      defaultText = Open(Of ManageBeta).textboxbeta.Text
-                      Open(Of ManageBeta).textboxbeta.Text = "4000"
-                      Open(Of ManageBeta).buttonOK.PerformClick()
+                      With DirectCast(dialog, ManageBeta)
+                          .textboxbeta.Text = "9000"
+                          .buttonApply.PerformClick()
+                          clamped = .textboxbeta.Text
+                          betaAfterClamp = form.beta
+                          .buttonSetDefault.PerformClick()
+                          defaultText = .textboxbeta.Text
+                          .textboxbeta.Text = "4000"
+                          .buttonOK.PerformClick()
+                      End With
                   End Sub)
         Assert.Equal("'a' is not a valid numeric character", warning)
         Assert.Equal("a", selected)
@@ -44,8 +48,10 @@ Public Class DialogTests
 
         Answering(Sub() form.buttonManageBeta.PerformClick(),
                   Sub(dialog)
-                      Open(Of ManageBeta).textboxbeta.Text = "5000"
-                      Open(Of ManageBeta).buttonCancel.PerformClick()
+                      With DirectCast(dialog, ManageBeta)
+                          .textboxbeta.Text = "5000"
+                          .buttonCancel.PerformClick()
+                      End With
                   End Sub)
         Assert.Equal(4000, form.beta)
         Assert.Empty(Application.OpenForms.OfType(Of ManageBeta))
@@ -57,10 +63,12 @@ Public Class DialogTests
         Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing
         Answering(Sub() form.Button1.PerformClick(),
                   Sub(dialog)
-                      Open(Of ManageResistors).TextBox1.Text = "1a5"
-                      Open(Of ManageResistors).TextBox2.Text = "2.42"
-                      Open(Of ManageResistors).TextBox3.Text = "0.6"
-                      Open(Of ManageResistors).buttonApply.PerformClick()
+                      With DirectCast(dialog, ManageResistors)
+                          .TextBox1.Text = "1a5"
+                          .TextBox2.Text = "2.42"
+                          .TextBox3.Text = "0.6"
+                          .buttonApply.PerformClick()
+                      End With
                   End Sub,
                   Sub(box)
                       warning = Message(box)
@@ -68,10 +76,11 @@ Public Class DialogTests
                       Press(box, "OK")
                   End Sub,
                   Sub(dialog)
-                      Dim resistors As ManageResistors = Open(Of ManageResistors)()
-                      resistors.TextBox1.Text = "7"
-                      resistors.buttonOK.PerformClick()
-                      clamped = resistors.TextBox1.Text
+                      With DirectCast(dialog, ManageResistors)
+                          .TextBox1.Text = "7"
+                          .buttonOK.PerformClick()
+                          clamped = .TextBox1.Text
+                      End With
                   End Sub)
         Assert.Equal("'a' is not a valid numeric character", warning)
         Assert.Equal("a", selected)
@@ -90,10 +99,12 @@ Public Class DialogTests
         form.Rprog = 0.6F
         Answering(Sub() form.Button1.PerformClick(),
                   Sub(dialog)
-                      Open(Of ManageResistors).buttonRclprog1Default.PerformClick()
-                      Open(Of ManageResistors).ButtonRclprog2Default.PerformClick()
-                      Open(Of ManageResistors).ButtonRprogDefault.PerformClick()
-                      Open(Of ManageResistors).buttonOK.PerformClick()
+                      With DirectCast(dialog, ManageResistors)
+                          .buttonRclprog1Default.PerformClick()
+                          .ButtonRclprog2Default.PerformClick()
+                          .ButtonRprogDefault.PerformClick()
+                          .buttonOK.PerformClick()
+                      End With
                   End Sub)
         Assert.Equal({1.21F, 1.21F, 0.499F}, {form.Rclprog1, form.Rclprog2, form.Rprog})
         Assert.Equal({"1.21", "1.21", "0.499"}, {form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text})
@@ -101,8 +112,10 @@ Public Class DialogTests
 
         Answering(Sub() form.Button1.PerformClick(),
                   Sub(dialog)
-                      Open(Of ManageResistors).TextBox1.Text = "3"
-                      Open(Of ManageResistors).buttonCancel.PerformClick()
+                      With DirectCast(dialog, ManageResistors)
+                          .TextBox1.Text = "3"
+                          .buttonCancel.PerformClick()
+                      End With
                   End Sub)
         Assert.Equal(1.21F, form.Rclprog1)
         Assert.Empty(Application.OpenForms.OfType(Of ManageResistors))
