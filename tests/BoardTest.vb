@@ -94,6 +94,24 @@ Public MustInherit Class BoardTest
         Assert.Empty(queue)
     End Sub
 
+    ''' <summary>
+    ''' Starts the program in a process of its own with this setting, as it may End; answers its
+    ''' first message box with the button, checks that the program then ended, and returns the
+    ''' box's text.
+    ''' </summary>
+    Protected Shared Function RunAlone(setting As String, value As String, button As String) As String
+        Dim child As New ProcessStartInfo("mono", """" & New Uri(GetType(Child).Assembly.CodeBase).LocalPath & """ " & button) With
+            {.UseShellExecute = False, .RedirectStandardOutput = True}
+        child.EnvironmentVariables(setting) = value
+        Using program As Process = Process.Start(child)
+            Dim ended As Boolean = program.WaitForExit(30000)
+            If Not ended Then program.Kill()
+            Assert.True(ended)
+            Assert.Equal(0, program.ExitCode)
+            Return program.StandardOutput.ReadToEnd().Trim()
+        End Using
+    End Function
+
     ''' <summary> The text of a message box. </summary>
     Friend Shared Function Message(box As Form) As String
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))

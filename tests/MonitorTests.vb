@@ -85,15 +85,7 @@ Public Class MonitorTests
 
     <Fact>
     Public Sub LostBoardWarnsAndCancelEndsTheProgram()
-        Dim child As New ProcessStartInfo("mono", """" & New Uri(GetType(Child).Assembly.CodeBase).LocalPath & """ Cancel") With
-            {.UseShellExecute = False, .RedirectStandardOutput = True}
-        child.EnvironmentVariables("DC1674AA_I2C") = "lost"
-        Using program As Process = Process.Start(child)
-            Dim output As String = program.StandardOutput.ReadToEnd()
-            Assert.True(program.WaitForExit(30000))
-            Assert.Equal(0, program.ExitCode)
-            Assert.Equal("Communication with OBDEREN4155 target board lost", output.Trim())
-        End Using
+        Assert.Equal("Communication with OBDEREN4155 target board lost", RunAlone("DC1674AA_I2C", "lost", "Cancel"))
     End Sub
 
 End Class

@@ -19,9 +19,10 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub OpenFailsWhenTheDC590BIsAbsent()
+    Public Sub AbsentDC590BFailsToOpenAndTheProgramEndsAfterOK()
         Environment.SetEnvironmentVariable("DC590B_DESCRIPTION", "ANOTHER BOARD")
         Assert.Equal("Open failed", New FTDIinterface().FTDIopenbyname("USB SERIAL CONTROLLER"))
+        Assert.Equal("OBDEREN4155 GUI: DC590 board not found!", RunAlone("DC590B_DESCRIPTION", "ANOTHER BOARD", "OK"))
     End Sub
 
 End Class
