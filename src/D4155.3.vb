@@ -41,14 +41,15 @@ Partial Public Class D4155
         If (File.Exists("OBDEREN4155Data.dat")) Then
             Dim pd As New OBDEREN4155PersistentData()
             ' This is a relative path, found in the current working directory.
-            Dim fs As Stream = New FileStream("OBDEREN4155Data.dat", FileMode.Open)
-            Dim formatter As BinaryFormatter = New BinaryFormatter()
-            pd = CType(formatter.Deserialize(fs), OBDEREN4155PersistentData)
-            beta = pd.Beta
-            Rclprog1 = pd.RCLPROG1
-            Rclprog2 = pd.RCLPROG2
-            Rprog = pd.RPROG
-            fs.Close()
+            ' Using closes the file also when Deserialize throws on a corrupt file.
+            Using fs As Stream = New FileStream("OBDEREN4155Data.dat", FileMode.Open)
+                Dim formatter As BinaryFormatter = New BinaryFormatter() With {.Binder = New PersistentDataBinder()}
+                pd = CType(formatter.Deserialize(fs), OBDEREN4155PersistentData)
+                beta = pd.Beta
+                Rclprog1 = pd.RCLPROG1
+                Rclprog2 = pd.RCLPROG2
+                Rprog = pd.RPROG
+            End Using
         End If
         updatecurrentlabels()
         Call Readall()
@@ -145,5 +146,20 @@ Partial Public Class D4155
     Private Sub SendSubaddress6()
         DC590B.FTDIsend("sS12S06S" + textboxSubaddress6.Text + "p")
     End Sub
+
+    ''' <summary>
+    ''' Lets MainForm_Load's formatter make OBDEREN4155PersistentData and no other type, so a data
+    ''' file that holds anything else is refused before any of it is built.
+    ''' </summary>
+    Private Class PersistentDataBinder
+        Inherits Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            If (typeName = GetType(OBDEREN4155PersistentData).FullName) Then
+                Return GetType(OBDEREN4155PersistentData)
+            End If
+            Throw New Runtime.Serialization.SerializationException("OBDEREN4155Data.dat holds " & typeName & ", not the saved values")
+        End Function
+    End Class
 
 End Class

@@ -162,6 +162,20 @@ Public Class DialogTests
         Assert.Equal("°C (ß = 4000)", form.Label10.Text)
         Assert.Equal({"2.5", "2.42", "0.6"}, {form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text})
         Assert.Equal({"484mA", "1500mA", "100% = 2A"}, {form.radioUCLPROG1.Text, form.radioU3000mA.Text, form.Label13.Text})
+        form.Close()
+
+        Using file As New IO.FileStream("OBDEREN4155Data.dat", IO.FileMode.Create)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(file, New List(Of Single) From {2.5F, 2.42F, 0.6F})
+        End Using
+        Dim refused As Exception = Nothing
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) refused = e.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            Start()
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.IsType(Of Runtime.Serialization.SerializationException)(refused)
     End Sub
 
 End Class
