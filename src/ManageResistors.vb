@@ -138,6 +138,7 @@ Public Class ManageResistors
                 ' Val returns a Double, and CSng narrows it to the Single stored for the board.
                 D4155.Rclprog1 = CSng(Val(TextBox1.Text))
                 ResistorsChanged = True
+                oldrclprog1 = TextBox1.Text
             End If
         End If
 
@@ -161,6 +162,7 @@ Public Class ManageResistors
             Else  'if no problem occurs
                 D4155.Rclprog2 = CSng(Val(TextBox2.Text))
                 ResistorsChanged = True
+                oldrclprog2 = TextBox2.Text
             End If
         End If
         '-----------------------------------------------
@@ -183,14 +185,9 @@ Public Class ManageResistors
             Else  'if no problem occurs
                 D4155.Rprog = CSng(Val(TextBox3.Text))
                 ResistorsChanged = True
+                oldrprog = TextBox3.Text
             End If
         End If
-
-        ' The baselines take whatever the boxes now show, including clamped text, so a later Apply
-        ' only checks boxes edited after this point.
-        oldrclprog1 = TextBox1.Text
-        oldrclprog2 = TextBox2.Text
-        oldrprog = TextBox3.Text
 
         If ResistorsChanged Then
             ' The readouts are refreshed only when at least one value was actually stored.
@@ -198,21 +195,28 @@ Public Class ManageResistors
         End If
         '--------------------reset change state
         ResistorsChanged = False
-        Me.Close()
+        ' A box whose entry was refused or clamped keeps its old baseline, and the dialog stays open
+        ' on it until the entry is stored or Cancel is pressed.
+        If (TextBox1.Text = oldrclprog1 And TextBox2.Text = oldrclprog2 And TextBox3.Text = oldrprog) Then
+            Me.Close()
+        End If
     End Sub
 
     'reset the old values (until the last apply button was clicked)
     Private Sub buttonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonCancel.Click
 
-        ' A default button writes D4155 and the box together, so this comparison finds no
-        ' difference and the default is kept after Cancel.
+        ' Each value is checked on its own. A default button writes D4155 and the box together, but
+        ' the stored Single widened to Double differs from Val of the box text, so the default is
+        ' undone too.
         If D4155.Rclprog1 <> Val(TextBox1.Text) Then
             TextBox1.Text = oldrclprog1
             D4155.Rclprog1 = CSng(Val(TextBox1.Text))
-        ElseIf D4155.Rclprog2 <> Val(TextBox2.Text) Then
+        End If
+        If D4155.Rclprog2 <> Val(TextBox2.Text) Then
             TextBox2.Text = oldrclprog2
             D4155.Rclprog2 = CSng(Val(TextBox2.Text))
-        ElseIf D4155.Rprog <> Val(TextBox3.Text) Then
+        End If
+        If D4155.Rprog <> Val(TextBox3.Text) Then
             TextBox3.Text = oldrprog
             D4155.Rprog = CSng(Val(TextBox3.Text))
         End If
@@ -225,8 +229,8 @@ Public Class ManageResistors
     End Sub
 
     ''' <summary>
-    ''' Same checks as OK, but the dialog stays open and the new texts become the values that Cancel
-    ''' restores.
+    ''' Same checks as OK, but the dialog stays open and the stored texts become the values that
+    ''' Cancel restores; a refused or clamped entry is checked again at the next OK or Apply.
     ''' </summary>
     Private Sub buttonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonApply.Click
 
@@ -251,6 +255,7 @@ Public Class ManageResistors
             Else  'if no problem occurs
                 D4155.Rclprog1 = CSng(Val(TextBox1.Text))
                 ResistorsChanged = True
+                oldrclprog1 = TextBox1.Text
             End If
         End If
         '-----------------------------------------------
@@ -273,6 +278,7 @@ Public Class ManageResistors
             Else  'if no problem occurs
                 D4155.Rclprog2 = CSng(Val(TextBox2.Text))
                 ResistorsChanged = True
+                oldrclprog2 = TextBox2.Text
             End If
         End If
         '-----------------------------------------------
@@ -295,16 +301,13 @@ Public Class ManageResistors
             Else  'if no problem occurs
                 D4155.Rprog = CSng(Val(TextBox3.Text))
                 ResistorsChanged = True
+                oldrprog = TextBox3.Text
             End If
         End If
 
         If ResistorsChanged Then
             DC1674AA.D4155.updatecurrentlabels()
         End If
-
-        oldrclprog1 = TextBox1.Text
-        oldrclprog2 = TextBox2.Text
-        oldrprog = TextBox3.Text
 
         '--------------------reset change state
         ResistorsChanged = False

@@ -60,14 +60,14 @@ Public Class DialogTests
     <Fact>
     Public Sub ChangeResistorsStoresValidValuesAndRefreshesTheMainWindow()
         Dim form As D4155 = Start()
-        Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing
+        Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing, rclprog1AfterClamp As Single
         Answering(Sub() form.Button1.PerformClick(),
                   Sub(dialog)
                       With DirectCast(dialog, ManageResistors)
                           .TextBox1.Text = "1a5"
                           .TextBox2.Text = "2.42"
                           .TextBox3.Text = "0.6"
-                          .buttonApply.PerformClick()
+                          .buttonOK.PerformClick()
                       End With
                   End Sub,
                   Sub(box)
@@ -78,16 +78,19 @@ Public Class DialogTests
                   Sub(dialog)
                       With DirectCast(dialog, ManageResistors)
                           .TextBox1.Text = "7"
-                          .buttonOK.PerformClick()
+                          .buttonApply.PerformClick()
                           clamped = .TextBox1.Text
+                          rclprog1AfterClamp = form.Rclprog1
+                          .buttonOK.PerformClick()
                       End With
                   End Sub)
         Assert.Equal("'a' is not a valid numeric character", warning)
         Assert.Equal("a", selected)
         Assert.Equal("5", clamped)
-        Assert.Equal({1.21F, 2.42F, 0.6F}, {form.Rclprog1, form.Rclprog2, form.Rprog})
-        Assert.Equal({"1.21", "2.42", "0.6"}, {form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text})
-        Assert.Equal({"1500mA", "1500mA", "1000mA"}, {form.radioU3000mA.Text, form.radioW3000mA.Text, form.radioUCLPROG1.Text})
+        Assert.Equal(1.21F, rclprog1AfterClamp)
+        Assert.Equal({5.0F, 2.42F, 0.6F}, {form.Rclprog1, form.Rclprog2, form.Rprog})
+        Assert.Equal({"5", "2.42", "0.6"}, {form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text})
+        Assert.Equal({"1500mA", "1500mA", "242mA"}, {form.radioU3000mA.Text, form.radioW3000mA.Text, form.radioUCLPROG1.Text})
         Assert.Equal("100% = 2A", form.Label13.Text)
     End Sub
 
@@ -102,6 +105,18 @@ Public Class DialogTests
                       With DirectCast(dialog, ManageResistors)
                           .buttonRclprog1Default.PerformClick()
                           .ButtonRclprog2Default.PerformClick()
+                          .TextBox3.Text = "3"
+                          .buttonCancel.PerformClick()
+                      End With
+                  End Sub)
+        Assert.Equal({2.5F, 2.42F, 0.6F}, {form.Rclprog1, form.Rclprog2, form.Rprog})
+        Assert.Empty(Application.OpenForms.OfType(Of ManageResistors))
+
+        Answering(Sub() form.Button1.PerformClick(),
+                  Sub(dialog)
+                      With DirectCast(dialog, ManageResistors)
+                          .buttonRclprog1Default.PerformClick()
+                          .ButtonRclprog2Default.PerformClick()
                           .ButtonRprogDefault.PerformClick()
                           .buttonOK.PerformClick()
                       End With
@@ -109,16 +124,6 @@ Public Class DialogTests
         Assert.Equal({1.21F, 1.21F, 0.499F}, {form.Rclprog1, form.Rclprog2, form.Rprog})
         Assert.Equal({"1.21", "1.21", "0.499"}, {form.TextBox2.Text, form.TextBox3.Text, form.TextBox4.Text})
         Assert.Equal({"3000mA", "1000mA", "100% = 2.4A"}, {form.radioU3000mA.Text, form.radioUCLPROG1.Text, form.Label13.Text})
-
-        Answering(Sub() form.Button1.PerformClick(),
-                  Sub(dialog)
-                      With DirectCast(dialog, ManageResistors)
-                          .TextBox1.Text = "3"
-                          .buttonCancel.PerformClick()
-                      End With
-                  End Sub)
-        Assert.Equal(1.21F, form.Rclprog1)
-        Assert.Empty(Application.OpenForms.OfType(Of ManageResistors))
     End Sub
 
     <Fact>
