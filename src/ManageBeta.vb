@@ -63,26 +63,28 @@ Partial Class ManageBeta
             ' SelectionStart counts from 0, while NumCheck counts from 1.
             textboxbeta.SelectionStart = NumCheck - 1
             MsgBox("'" & Mid(textboxbeta.Text, NumCheck, 1) & "' is not a valid numeric character", MsgBoxStyle.OkOnly, "Warning")
+            Exit Sub
         Else 'if number entered then validate against min
             ' An out-of-range value only rewrites the box to the nearest bound; beta is not stored
-            ' on this pass.
+            ' on this pass, and the dialog stays open, as it does after the warning above.
             If Val(textboxbeta.Text) < Minbeta Then
                 textboxbeta.Text = Minbeta.ToString
                 textboxbeta.Focus()
+                Exit Sub
             ElseIf Val(textboxbeta.Text) > Maxbeta Then
                 textboxbeta.Text = Maxbeta.ToString
                 textboxbeta.Focus()
+                Exit Sub
             Else
                 D4155.beta = Val(textboxbeta.Text)
                 BetaChanged = True
             End If
         End If
 
-        ' oldbeta takes the box text whether or not it was stored, so a later Cancel restores this
-        ' text.
+        ' Reached only when beta was stored; oldbeta takes the stored text.
         oldbeta = textboxbeta.Text
         If BetaChanged = True Then
-            D4155.Label10.Text = "°C (ß = " & textboxbeta.Text & ")"
+            D4155.Label10.Text = "°C (ß = " & D4155.beta & ")"
         End If
         BetaChanged = False
         Me.Close()
@@ -121,7 +123,7 @@ Partial Class ManageBeta
 
         oldbeta = textboxbeta.Text
         If BetaChanged = True Then
-            D4155.Label10.Text = "°C (ß = " & textboxbeta.Text & ")"
+            D4155.Label10.Text = "°C (ß = " & D4155.beta & ")"
         End If
         BetaChanged = False
     End Sub
