@@ -24,6 +24,8 @@ Partial Public Class D4155
             checkboxBatteryConditioner.Checked = True
         Else
             checkboxBatteryConditioner.Checked = False
+            checkboxBatteryConditioner.Text = "Battery Conditioner Disabled"
+            checkboxBatteryConditioner.BackColor = Color.Yellow
         End If
 
         ' Bit 5 set selects radioLockoutID; clear selects radioEnOTGwID.
@@ -520,7 +522,7 @@ Partial Public Class D4155
 
             'DC590B responds but gets no ACK
         ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
-            MsgBox("OBDEREN4155 demo board did not ACK!" + vbCrLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
+            If MsgBox("OBDEREN4155 demo board did not ACK!" + vbCrLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!") = MsgBoxResult.Cancel Then End
         End If
 
     End Sub
