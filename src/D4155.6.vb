@@ -209,6 +209,9 @@ Partial Class D4155
     Private Sub buttonManageBeta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonManageBeta.Click
         Dim frmmanagebeta As New ManageBeta
         frmmanagebeta.ShowDialog()
+        ' Disposed here, on this thread: Mono's finalizer would dispose it on its own thread and lay
+        ' out this window from there, which can crash the program.
+        frmmanagebeta.Dispose()
         ' ShowDialog blocks until the beta dialog closes, so this label reflects any value stored
         ' there.
         Label10.Text = "°C (ß = " & beta.ToString() & ")"
@@ -273,6 +276,7 @@ Partial Class D4155
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim frmmanageResistors As New ManageResistors
         frmmanageResistors.ShowDialog()
+        frmmanageResistors.Dispose()
     End Sub
 
     Public Sub MainForm_UnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
