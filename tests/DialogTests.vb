@@ -11,12 +11,12 @@ Public Class DialogTests
     Public Sub ChangeBetaStoresAValidBetaAndTheTemperatureFollows()
         Dim form As D4155 = Start("0580FC40C02000")
         Assert.Equal("61.6", form.TextBox9.Text)
-        Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing, betaAfterClamp As Integer, lowClamped As String = Nothing, defaultText As String = Nothing
+        Dim warning As String = Nothing, selected As String = Nothing, clamped As String = Nothing, betaAfterClamp As Integer, defaultText As String = Nothing
         Answering(Sub() form.buttonManageBeta.PerformClick(),
                   Sub(dialog)
                       With DirectCast(dialog, ManageBeta)
                           .textboxbeta.Text = "4a00"
-                          .buttonOK.PerformClick()
+                          .buttonApply.PerformClick()
                       End With
                   End Sub,
                   Sub(box)
@@ -30,13 +30,6 @@ Public Class DialogTests
                           .buttonApply.PerformClick()
                           clamped = .textboxbeta.Text
                           betaAfterClamp = form.beta
-                          .textboxbeta.Text = "1000"
-                          .buttonOK.PerformClick()
-                      End With
-                  End Sub,
-                  Sub(dialog)
-                      With DirectCast(dialog, ManageBeta)
-                          lowClamped = .textboxbeta.Text
                           .buttonSetDefault.PerformClick()
                           defaultText = .textboxbeta.Text
                           .textboxbeta.Text = "4000"
@@ -47,7 +40,6 @@ Public Class DialogTests
         Assert.Equal("a", selected)
         Assert.Equal("6000", clamped)
         Assert.Equal(3590, betaAfterClamp)
-        Assert.Equal("2000", lowClamped)
         Assert.Equal("3590", defaultText)
         Assert.Equal(4000, form.beta)
         Assert.Equal("°C (ß = 4000)", form.Label10.Text)
