@@ -146,4 +146,9 @@ Partial Class D4155
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents cmdQSView As System.Windows.Forms.Button
+    Public WithEvents Logo As System.Windows.Forms.PictureBox
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents comClearInterrupt As System.Windows.Forms.Button
+    Public WithEvents InterruptFlag As System.Windows.Forms.Label
 End Class

@@ -1,4 +1,0 @@
-Partial Public Class D4155
-    Inherits System.Windows.Forms.Form
-
-End Class
