@@ -25,7 +25,7 @@ Partial Class D4155
             x = CByte(Val("&H" & textboxSubaddress6.Text))
             ' Bit 1 (value 2) of subaddress 6 is forced on or off. 253 is 255 minus 2, so the
             ' other seven bits keep their values.
-            x = (x Or 2)
+            x = (x Or ForceOTGBoostMask)
         Else
             x = CByte(Val("&H" & textboxSubaddress6.Text))
             x = (x And 253)
@@ -53,7 +53,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKCHARGER.Checked Then
-            x = (x Or 128)
+            x = (x Or ChargerInterruptMask)
         Else
             x = (x And 127)
         End If
@@ -76,7 +76,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKFAULTS.Checked Then
-            x = (x Or 64)
+            x = (x Or FaultsInterruptMask)
         Else
             x = (x And 191)
         End If
@@ -99,7 +99,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKEXTPOWER.Checked Then
-            x = (x Or 32)
+            x = (x Or ExtpowerInterruptMask)
         Else
             x = (x And 223)
         End If
@@ -122,7 +122,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKOTG.Checked Then
-            x = (x Or 16)
+            x = (x Or OTGInterruptMask)
         Else
             x = (x And 239)
         End If
@@ -145,7 +145,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKATILIM.Checked Then
-            x = (x Or 8)
+            x = (x Or AtILIMInterruptMask)
         Else
             x = (x And 247)
         End If
@@ -170,7 +170,7 @@ Partial Class D4155
 
         x = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKINPUTUVCL.Checked Then
-            x = (x Or 4)
+            x = (x Or InputUVCLInterruptMask)
         Else
             x = (x And 251)
         End If
@@ -192,7 +192,7 @@ Partial Class D4155
         DC590B.FTDIsend("sS12S06S" & textboxSubaddress6.Text & "p")
         ' Keeps only bits 7 to 5 of the subaddress 3 value as a number 0 to 7. For example, &HA3
         ' And &HE0 is &HA0, and shifting right by five gives 5.
-        PreviousChargerStatus = (Val("&H" & textboxSubaddress3.Text) And &HE0) >> 5    'mask charger state bits
+        PreviousChargerStatus = (Val("&H" & textboxSubaddress3.Text) And ChargerStatusMask) >> 5    'mask charger state bits
     End Sub
 
     Private Sub cmdQSView_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQSView.Click

@@ -24,7 +24,7 @@ Partial Public Class D4155
         CHARGER_ENABLED = Val("&H" & Strings.Right(DC590B.strReadBuffer, 2))
         ' Sets bit 6 of the second byte before it is written back; the first byte is written back
         ' as read.
-        CHARGER_ENABLED = CHARGER_ENABLED Or 64
+        CHARGER_ENABLED = CHARGER_ENABLED Or GPIO1DirMask
 
         ' Hex() drops the leading zero below 16 (5 gives "5"), so "0" is added to keep two hex
         ' digits after each S, e.g. "S05".

@@ -14,13 +14,13 @@ Partial Public Class D4155
         TempByte = Val("&H" & textboxSubaddress0.Text)
         ' Val returns a Double that is narrowed to Byte, so each register textbox must hold at
         ' most FF. A nonzero And result counts as True.
-        If (TempByte And 128) Then
+        If (TempByte And DisableUVCLMask) Then
             checkboxInputUVCL.Checked = True
         Else
             checkboxInputUVCL.Checked = False
         End If
 
-        If (TempByte And 64) Then
+        If (TempByte And ConditionerMask) Then
             checkboxBatteryConditioner.Checked = True
         Else
             checkboxBatteryConditioner.Checked = False
@@ -29,7 +29,7 @@ Partial Public Class D4155
         End If
 
         ' Bit 5 set selects radioLockoutID; clear selects radioEnOTGwID.
-        If (TempByte And 32) Then
+        If (TempByte And LockoutIDMask) Then
             radioLockoutID.Checked = True
         Else
             radioEnOTGwID.Checked = True
@@ -37,40 +37,40 @@ Partial Public Class D4155
 
         ' The low five bits hold the input limit code. Codes 16 to 30 have no button and show as
         ' 100mA. The radioU click handlers write the same codes, so keep both tables in step.
-        Select Case (TempByte And 31)
-            Case 31
+        Select Case (TempByte And ILIMbitsMask)
+            Case ILIMCLPROG1Mask
                 radioUCLPROG1.Checked = True
-            Case 0
+            Case ILIM100mAMask
                 radioU100mA.Checked = True
-            Case 15
+            Case ILIM25mAMask
                 radioU25mA.Checked = True
-            Case 1
+            Case ILIM500mAMask
                 radioU500mA.Checked = True
-            Case 2
+            Case ILIM600mAMask
                 radioU600mA.Checked = True
-            Case 3
+            Case ILIM700mAMask
                 radioU700mA.Checked = True
-            Case 4
+            Case ILIM800mAMask
                 radioU800mA.Checked = True
-            Case 5
+            Case ILIM900mAMask
                 radioU900mA.Checked = True
-            Case 6
+            Case ILIM1000mAMask
                 radioU1000mA.Checked = True
-            Case 7
+            Case ILIM1250mAMask
                 radioU1250mA.Checked = True
-            Case 8
+            Case ILIM1500mAMask
                 radioU1500mA.Checked = True
-            Case 9
+            Case ILIM1750mAMask
                 radioU1750mA.Checked = True
-            Case 10
+            Case ILIM2000mAMask
                 radioU2000mA.Checked = True
-            Case 11
+            Case ILIM2250mAMask
                 radioU2250mA.Checked = True
-            Case 12
+            Case ILIM2500mAMask
                 radioU2500mA.Checked = True
-            Case 13
+            Case ILIM2750mAMask
                 radioU2750mA.Checked = True
-            Case 14
+            Case ILIM3000mAMask
                 radioU3000mA.Checked = True
             Case Else
                 radioU100mA.Checked = True
@@ -81,7 +81,7 @@ Partial Public Class D4155
         ' on it.
         TempByte = Val("&H" & textboxSubaddress1.Text)
 
-        If (TempByte And 128) Then
+        If (TempByte And PriorityMask) Then
             radioUSBInput.Checked = True
         Else
             radioWALLInput.Checked = True
@@ -89,51 +89,51 @@ Partial Public Class D4155
 
         ' Bits 6..5 select the timer: 11 is radioTimer2, 01 radioTimer8, 10 radioTimer1, 00
         ' radioTimer4. The both-bits case is tested first so it is not taken as a single bit.
-        If ((TempByte And 96) = 96) Then
+        If ((TempByte And TimerbitsMask) = TimerbitsMask) Then
             radioTimer2.Checked = True
-        ElseIf ((TempByte And 32) = 32) Then
+        ElseIf ((TempByte And Timer8HourMask) = Timer8HourMask) Then
             radioTimer8.Checked = True
-        ElseIf ((TempByte And 64) = 64) Then
+        ElseIf ((TempByte And Timer1Hourmask) = Timer1Hourmask) Then
             radioTimer1.Checked = True
         Else
             radioTimer4.Checked = True
         End If
 
         ' Same code table as register 0, for the WALL limit.
-        Select Case (TempByte And 31)
-            Case 31
+        Select Case (TempByte And ILIMbitsMask)
+            Case ILIMCLPROG1Mask
                 radioWCLPROG1.Checked = True
-            Case 0
+            Case ILIM100mAMask
                 radioW100mA.Checked = True
-            Case 15
+            Case ILIM25mAMask
                 radioW25mA.Checked = True
-            Case 1
+            Case ILIM500mAMask
                 radioW500mA.Checked = True
-            Case 2
+            Case ILIM600mAMask
                 radioW600mA.Checked = True
-            Case 3
+            Case ILIM700mAMask
                 radioW700mA.Checked = True
-            Case 4
+            Case ILIM800mAMask
                 radioW800mA.Checked = True
-            Case 5
+            Case ILIM900mAMask
                 radioW900mA.Checked = True
-            Case 6
+            Case ILIM1000mAMask
                 radioW1000mA.Checked = True
-            Case 7
+            Case ILIM1250mAMask
                 radioW1250mA.Checked = True
-            Case 8
+            Case ILIM1500mAMask
                 radioW1500mA.Checked = True
-            Case 9
+            Case ILIM1750mAMask
                 radioW1750mA.Checked = True
-            Case 10
+            Case ILIM2000mAMask
                 radioW2000mA.Checked = True
-            Case 11
+            Case ILIM2250mAMask
                 radioW2250mA.Checked = True
-            Case 12
+            Case ILIM2500mAMask
                 radioW2500mA.Checked = True
-            Case 13
+            Case ILIM2750mAMask
                 radioW2750mA.Checked = True
-            Case 14
+            Case ILIM3000mAMask
                 radioW3000mA.Checked = True
             Case Else
                 radioW100mA.Checked = True
@@ -143,11 +143,11 @@ Partial Public Class D4155
         TempByte = Val("&H" & textboxSubaddress2.Text)
         ' Bits 3..2: 11 is radioVFLOAT420, 01 radioVFLOAT410, 10 radioVFLOAT415, 00
         ' radioVFLOAT405. The codes are not in value order, so keep the tests as they are.
-        If ((TempByte And 12) = 12) Then
+        If ((TempByte And VfloatMask) = VfloatMask) Then
             radioVFLOAT420.Checked = True
-        ElseIf ((TempByte And 4) = 4) Then
+        ElseIf ((TempByte And Vfloat410Mask) = Vfloat410Mask) Then
             radioVFLOAT410.Checked = True
-        ElseIf ((TempByte And 8) = 8) Then
+        ElseIf ((TempByte And Vfloat415Mask) = Vfloat415Mask) Then
             radioVFLOAT415.Checked = True
         Else
             radioVFLOAT405.Checked = True
@@ -155,11 +155,11 @@ Partial Public Class D4155
 
 
         ' Bits 1..0: 11 is radioCXSET5, 01 radioCXSET20, 10 radioCXSET2, 00 radioCXSET10.
-        If ((TempByte And 3) = 3) Then
+        If ((TempByte And CoverXMask) = CoverXMask) Then
             radioCXSET5.Checked = True
-        ElseIf ((TempByte And 1) = 1) Then
+        ElseIf ((TempByte And CoverX20Mask) = CoverX20Mask) Then
             radioCXSET20.Checked = True
-        ElseIf ((TempByte And 2) = 2) Then
+        ElseIf ((TempByte And CoverX02Mask) = CoverX02Mask) Then
             radioCXSET2.Checked = True
         Else
             radioCXSET10.Checked = True
@@ -167,36 +167,36 @@ Partial Public Class D4155
 
         ' The charge current code is the top nibble in steps of 16. All 16 values have a case, so
         ' nothing falls through. Example: 0xA3 And 240 = 160.
-        Select Case (TempByte And 240)
-            Case 240
+        Select Case (TempByte And ICHARGEMask)
+            Case ICHARGEMask
                 radioIcharge100.Checked = True
-            Case 224
+            Case ICHARGE9375Mask
                 radioIcharge9375.Checked = True
-            Case 208
+            Case ICHARGE8750Mask
                 radioIcharge8750.Checked = True
-            Case 192
+            Case ICHARGE8125Mask
                 radioIcharge8125.Checked = True
-            Case 176
+            Case ICHARGE7500Mask
                 radioIcharge7500.Checked = True
-            Case 160
+            Case ICHARGE6875Mask
                 radioIcharge6875.Checked = True
-            Case 144
+            Case ICHARGE6250Mask
                 radioIcharge6250.Checked = True
-            Case 128
+            Case ICHARGE5625Mask
                 radioIcharge5625.Checked = True
-            Case 112
+            Case ICHARGE5000Mask
                 radioIcharge5000.Checked = True
-            Case 96
+            Case ICHARGE4375Mask
                 radioIcharge4375.Checked = True
-            Case 80
+            Case ICHARGE3750Mask
                 radioIcharge3750.Checked = True
-            Case 64
+            Case ICHARGE3125Mask
                 radioIcharge3125.Checked = True
-            Case 48
+            Case ICHARGE2500Mask
                 radioIcharge2500.Checked = True
-            Case 32
+            Case ICHARGE1875Mask
                 radioIcharge1875.Checked = True
-            Case 16
+            Case ICHARGE1250Mask
                 radioIcharge1250.Checked = True
             Case 0
                 radioIcharge0000.Checked = True
@@ -204,7 +204,7 @@ Partial Public Class D4155
 
 
         TempByte = Val("&H" & textboxSubaddress3.Text)
-        If (TempByte And 16) = 16 Then
+        If (TempByte And IDDetectMask) = IDDetectMask Then
             checkboxIDDETECT.Checked = True
             checkboxIDDETECT.BackColor = Color.Green
             checkboxIDDETECT.Text = "ID Detect = Enable OTG Boost Regulator"
@@ -214,7 +214,7 @@ Partial Public Class D4155
             checkboxIDDETECT.Text = "ID Detect = Do Not Enable OTG Boost Regulator"
         End If
 
-        If (TempByte And 8) = 8 Then
+        If (TempByte And EnBoostMask) = EnBoostMask Then
             checkboxENBOOST.Checked = True
             checkboxENBOOST.BackColor = Color.Green
             checkboxENBOOST.Text = "OTG Boost Regulator Enabled"
@@ -226,7 +226,7 @@ Partial Public Class D4155
 
         ' Bits 2 and 1 both set means over temperature. This test must come before the single-bit
         ' tests, or a value of 6 would be shown as too cold.
-        If (TempByte And 6) = 6 Then
+        If (TempByte And NTCSTATMask) = NTCSTATMask Then
             TextBox10.Text = "Overtemperature"
             CheckBox1.Checked = True
             CheckBox1.BackColor = Color.Red
@@ -237,7 +237,7 @@ Partial Public Class D4155
                 checkboxBatteryConditioner.Text = "Battery Conditioner enabled and conditioning battery" 'The Battery Conditioner is enabled and is conditioning the battery
                 checkboxBatteryConditioner.BackColor = Color.Green
             End If
-        ElseIf (TempByte And 2) = 2 Then
+        ElseIf (TempByte And NTCSTATColdMask) = NTCSTATColdMask Then
             TextBox10.Text = "NTC too cold to charge"
             CheckBox1.Checked = False
             CheckBox1.BackColor = Color.Yellow
@@ -246,7 +246,7 @@ Partial Public Class D4155
                 checkboxBatteryConditioner.Text = "Battery Conditioner enabled pending NTC validation" 'BC is enabled but is pending validation of the battery temperature
                 checkboxBatteryConditioner.BackColor = Color.LightGreen
             End If
-        ElseIf (TempByte And 4) = 4 Then
+        ElseIf (TempByte And NTCSTATHotMask) = NTCSTATHotMask Then
             TextBox10.Text = "NTC too hot to charge"
             CheckBox1.Checked = False
             CheckBox1.BackColor = Color.Yellow
@@ -268,7 +268,7 @@ Partial Public Class D4155
 
         ' Bits 7..5 of register 3 are the charger status code, 0 to 7. Example: 0x64 And 224 =
         ' 0x60, shifted right by 5 gives 3.
-        TempByte = (TempByte And 224) >> 5
+        TempByte = (TempByte And ChargerStatusMask) >> 5
 
         ' A PreviousChargerStatus of 8 means not yet set. The status code is only 0 to 7, so the
         ' first pass always stores it. After that it changes only while no interrupt is pending,
@@ -323,7 +323,7 @@ Partial Public Class D4155
 
         ' For these three availability bits a set bit is green. For the fault bits below a set bit
         ' is red.
-        If (TempInt And 128) = 128 Then
+        If (TempInt And EXTPWRGDMask) = EXTPWRGDMask Then
             checkboxEXTPWRGD.Checked = True
             checkboxEXTPWRGD.BackColor = Color.Green
             checkboxEXTPWRGD.Text = "External Power Available"
@@ -332,7 +332,7 @@ Partial Public Class D4155
             checkboxEXTPWRGD.BackColor = Color.Red
             checkboxEXTPWRGD.Text = "External Power Not Available"
         End If
-        If (TempInt And 64) = 64 Then
+        If (TempInt And USBSENSGDMask) = USBSENSGDMask Then
             checkboxUSBSENSGD.Checked = True
             checkboxUSBSENSGD.BackColor = Color.Green
             checkboxUSBSENSGD.Text = "USB Input Power Available"
@@ -341,7 +341,7 @@ Partial Public Class D4155
             checkboxUSBSENSGD.BackColor = Color.Red
             checkboxUSBSENSGD.Text = "USB Input Power Not Available"
         End If
-        If (TempInt And 32) = 32 Then
+        If (TempInt And WALLSENSGDMask) = WALLSENSGDMask Then
             checkboxWALLSENSGD.Checked = True
             checkboxWALLSENSGD.BackColor = Color.Green
             checkboxWALLSENSGD.Text = "WALL Power Available"
@@ -351,7 +351,7 @@ Partial Public Class D4155
             checkboxWALLSENSGD.Text = "WALL Power Not Available"
         End If
 
-        If (TempInt And 16) = 16 Then
+        If (TempInt And AtILIMMask) = AtILIMMask Then
             checkboxATILIM.Checked = True
             checkboxATILIM.BackColor = Color.Red
             checkboxATILIM.Text = "Input Current Limit Detected"
@@ -360,7 +360,7 @@ Partial Public Class D4155
             checkboxATILIM.BackColor = Color.Green
             checkboxATILIM.Text = "Input Current Limit Not Detected"
         End If
-        If (TempInt And 8) = 8 Then
+        If (TempInt And AtUVCLMask) = AtUVCLMask Then
             checkboxINPUTUVCLACTIVE.Checked = True
             checkboxINPUTUVCLACTIVE.BackColor = Color.Red
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Detected"
@@ -369,7 +369,7 @@ Partial Public Class D4155
             checkboxINPUTUVCLACTIVE.BackColor = Color.Green
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Not Detected"
         End If
-        If (TempInt And 4) = 4 Then
+        If (TempInt And OVPActiveMask) = OVPActiveMask Then
             checkboxOVPACTIVE.Checked = True
             checkboxOVPACTIVE.BackColor = Color.Red
             checkboxOVPACTIVE.Text = "Input OverVoltage Detected"
@@ -378,11 +378,11 @@ Partial Public Class D4155
             checkboxOVPACTIVE.BackColor = Color.Green
             checkboxOVPACTIVE.Text = "Input OverVoltage Not Detected"
         End If
-        If (TempInt And 2) = 2 Then
+        If (TempInt And OTGFaultMask) = OTGFaultMask Then
             checkboxOTGFAULT.Checked = True
             checkboxOTGFAULT.BackColor = Color.Red
             checkboxOTGFAULT.Text = "OTG Boost Regulator Fault Detected"
-        ElseIf (Val("&H" & textboxSubaddress3.Text) And 8) Then
+        ElseIf (Val("&H" & textboxSubaddress3.Text) And EnBoostMask) Then
             checkboxOTGFAULT.Checked = False
             checkboxOTGFAULT.BackColor = Color.Green
             checkboxOTGFAULT.Text = "OTG Boost Regulator Operating Normally"
@@ -391,7 +391,7 @@ Partial Public Class D4155
             checkboxOTGFAULT.BackColor = Color.Yellow
             checkboxOTGFAULT.Text = "OTG Regulator Not On"
         End If
-        If (TempInt And 1) = 1 Then
+        If (TempInt And BadCellMask) = BadCellMask Then
             checkboxBADCELL.Checked = True
             checkboxBADCELL.BackColor = Color.Red
             checkboxBADCELL.Text = "Bad Battery Cell Detected"
@@ -419,37 +419,37 @@ Partial Public Class D4155
         TempInt = Val("&H" & textboxSubaddress6.Text)
 
         ' Bits 7..1 of register 6 map to checkboxes; bit 0 has no control here.
-        If (TempInt And 128) = 128 Then
+        If (TempInt And ChargerInterruptMask) = ChargerInterruptMask Then
             checkboxUNMASKCHARGER.Checked = True
         Else
             checkboxUNMASKCHARGER.Checked = False
         End If
-        If (TempInt And 64) = 64 Then
+        If (TempInt And FaultsInterruptMask) = FaultsInterruptMask Then
             checkboxUNMASKFAULTS.Checked = True
         Else
             checkboxUNMASKFAULTS.Checked = False
         End If
-        If (TempInt And 32) = 32 Then
+        If (TempInt And ExtpowerInterruptMask) = ExtpowerInterruptMask Then
             checkboxUNMASKEXTPOWER.Checked = True
         Else
             checkboxUNMASKEXTPOWER.Checked = False
         End If
-        If (TempInt And 16) = 16 Then
+        If (TempInt And OTGInterruptMask) = OTGInterruptMask Then
             checkboxUNMASKOTG.Checked = True
         Else
             checkboxUNMASKOTG.Checked = False
         End If
-        If (TempInt And 8) = 8 Then
+        If (TempInt And AtILIMInterruptMask) = AtILIMInterruptMask Then
             checkboxUNMASKATILIM.Checked = True
         Else
             checkboxUNMASKATILIM.Checked = False
         End If
-        If (TempInt And 4) = 4 Then
+        If (TempInt And InputUVCLInterruptMask) = InputUVCLInterruptMask Then
             checkboxUNMASKINPUTUVCL.Checked = True
         Else
             checkboxUNMASKINPUTUVCL.Checked = False
         End If
-        If (TempInt And 2) = 2 Then
+        If (TempInt And ForceOTGBoostMask) = ForceOTGBoostMask Then
             checkboxUSERFORCEOTG.Checked = True
         Else
             checkboxUSERFORCEOTG.Checked = False
@@ -473,7 +473,7 @@ Partial Public Class D4155
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = Color.Yellow
             checkboxLOWBAT.Text = "Low Battery Detect Not Valid"
-        ElseIf (TempInt And 1) = 1 Then
+        ElseIf (TempInt And LowBatMask) = LowBatMask Then
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = Color.Red
             checkboxLOWBAT.Text = "Low Battery Detected"
@@ -497,7 +497,7 @@ Partial Public Class D4155
         TempByte = Val("&H" & Strings.Left(DC590B.strReadBuffer, 2))
         DC590B.FTDIsend("MI")
         ' Bit 3 is active low: a cleared bit means an interrupt is pending.
-        If (TempByte And 8) = 0 Then
+        If (TempByte And GPIO1StatusMask) = 0 Then
             InterruptFlag.Text = "Interrupt Pending"
             InterruptFlag.BackColor = Color.Red
         Else
@@ -543,7 +543,7 @@ Partial Public Class D4155
         TempByte = Val("&H" & textboxSubaddress0.Text)
 
         If (checkboxInputUVCL.Checked = True) Then
-            TempByte = TempByte Or 128
+            TempByte = TempByte Or DisableUVCLMask
         Else
             ' 127 is 0x7F, which clears only bit 7.
             TempByte = TempByte And 127
@@ -566,7 +566,7 @@ Partial Public Class D4155
         TempByte = Val("&H" & textboxSubaddress0.Text)
 
         If (radioLockoutID.Checked = True) Then
-            TempByte = TempByte Or 32
+            TempByte = TempByte Or LockoutIDMask
         End If
 
         If (TempByte < 16) Then
@@ -598,7 +598,7 @@ Partial Public Class D4155
         TempByte = Val("&H" & textboxSubaddress0.Text)
 
         If (checkboxBatteryConditioner.Checked = True) Then
-            TempByte = TempByte Or 64
+            TempByte = TempByte Or ConditionerMask
             checkboxBatteryConditioner.Text = "Battery Conditioner enabled pending NTC validation" 'BC is enabled but is pending validation of the battery temperature
             checkboxBatteryConditioner.BackColor = Color.LightGreen
         Else
@@ -627,7 +627,7 @@ Partial Public Class D4155
             ' 224 is 0xE0: it keeps bits 7..5 and clears the 5-bit limit code before the new code
             ' is ORed in. Example: 0xC4 becomes 0xC0 Or 15 = 0xCF.
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 15
+            TempByte = TempByte Or ILIM25mAMask
         End If
 
         If (TempByte < 16) Then
@@ -643,7 +643,7 @@ Partial Public Class D4155
         If (radioU100mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 0
+            TempByte = TempByte Or ILIM100mAMask
         End If
 
         If (TempByte < 16) Then
@@ -659,7 +659,7 @@ Partial Public Class D4155
         If (radioU500mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 1
+            TempByte = TempByte Or ILIM500mAMask
         End If
 
         If (TempByte < 16) Then
@@ -675,7 +675,7 @@ Partial Public Class D4155
         If (radioU600mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 2
+            TempByte = TempByte Or ILIM600mAMask
         End If
 
         If (TempByte < 16) Then
@@ -691,7 +691,7 @@ Partial Public Class D4155
         If (radioU700mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 3
+            TempByte = TempByte Or ILIM700mAMask
         End If
 
         If (TempByte < 16) Then
@@ -707,7 +707,7 @@ Partial Public Class D4155
         If (radioU800mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 4
+            TempByte = TempByte Or ILIM800mAMask
         End If
 
         If (TempByte < 16) Then
@@ -723,7 +723,7 @@ Partial Public Class D4155
         If (radioU900mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 5
+            TempByte = TempByte Or ILIM900mAMask
         End If
 
         If (TempByte < 16) Then
@@ -739,7 +739,7 @@ Partial Public Class D4155
         If (radioU1000mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 6
+            TempByte = TempByte Or ILIM1000mAMask
         End If
 
         If (TempByte < 16) Then
@@ -755,7 +755,7 @@ Partial Public Class D4155
         If (radioU1250mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 7
+            TempByte = TempByte Or ILIM1250mAMask
         End If
 
         If (TempByte < 16) Then
@@ -771,7 +771,7 @@ Partial Public Class D4155
         If (radioU1500mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 8
+            TempByte = TempByte Or ILIM1500mAMask
         End If
 
         If (TempByte < 16) Then
@@ -787,7 +787,7 @@ Partial Public Class D4155
         If (radioU1750mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 9
+            TempByte = TempByte Or ILIM1750mAMask
         End If
 
         If (TempByte < 16) Then
@@ -803,7 +803,7 @@ Partial Public Class D4155
         If (radioU2000mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 10
+            TempByte = TempByte Or ILIM2000mAMask
         End If
 
         If (TempByte < 16) Then
@@ -819,7 +819,7 @@ Partial Public Class D4155
         If (radioU2250mA.Checked = True) Then
             TempByte = Val("&h" & textboxSubaddress0.Text)
             TempByte = TempByte And (224)
-            TempByte = TempByte Or 11
+            TempByte = TempByte Or ILIM2250mAMask
         End If
 
         If (TempByte < 16) Then

@@ -20,7 +20,7 @@ Partial Public Class D4155
             ' E0 keeps bits 7 to 5 and clears the five-bit current-limit field in bits 4 to 0.
             ' Example: "E5" And E0 gives E0, then Or 0C gives EC.
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HC
+            value_to_send = value_to_send Or ILIM2500mAMask
         End If
 
         ' Hex gives no leading zero, so Hex(12) is "C"; the pad keeps two digits and shows "0C".
@@ -39,7 +39,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress0.Text)
             ' Code 0D in bits 4 to 0; bits 7 to 5 are unchanged.
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HD
+            value_to_send = value_to_send Or ILIM2750mAMask
         End If
 
         If value_to_send < 16 Then
@@ -57,7 +57,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress0.Text)
             ' Code 0E in bits 4 to 0; bits 7 to 5 are unchanged.
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HE
+            value_to_send = value_to_send Or ILIM3000mAMask
         End If
 
         If value_to_send < 16 Then
@@ -75,7 +75,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress0.Text)
             ' Code 1F sets every bit of the five-bit field. Example: E5 gives FF.
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H1F
+            value_to_send = value_to_send Or ILIMCLPROG1Mask
         End If
 
         If value_to_send < 16 Then
@@ -93,7 +93,7 @@ Partial Public Class D4155
             ' Bit 7 of register 1 selects the input: it is set here and cleared by radioWALLInput.
             ' The timer and wall-limit bits pass through unchanged. Example: 25 Or 80 gives A5.
             value_to_send = Val("&H" & textboxSubaddress1.Text)
-            value_to_send = value_to_send Or &H80
+            value_to_send = value_to_send Or PriorityMask
         End If
 
         If value_to_send < 16 Then
@@ -131,7 +131,7 @@ Partial Public Class D4155
             ' low five bits. Codes: Timer4 is 00, Timer8 is 01 (20), Timer1 is 10 (40), Timer2 is
             ' 11 (60). Example: E5 And 9F gives 85, then Or 20 gives A5.
             value_to_send = value_to_send And &H9F
-            value_to_send = value_to_send Or &H20
+            value_to_send = value_to_send Or Timer8HourMask
         End If
 
         If value_to_send < 16 Then
@@ -166,7 +166,7 @@ Partial Public Class D4155
             value_to_send = Val("&H" & textboxSubaddress1.Text)
             ' Code 60 sets both timer bits, so no mask is needed first. Or alone gives the same
             ' result as And 9F followed by Or 60.
-            value_to_send = value_to_send Or &H60
+            value_to_send = value_to_send Or TimerbitsMask
         End If
 
         If value_to_send < 16 Then
@@ -184,7 +184,7 @@ Partial Public Class D4155
             value_to_send = Val("&H" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &H9F
             ' Code 40 sets bit 6 and leaves bit 5 clear after the mask.
-            value_to_send = value_to_send Or &H40
+            value_to_send = value_to_send Or Timer1Hourmask
         End If
 
         If value_to_send < 16 Then
@@ -204,7 +204,7 @@ Partial Public Class D4155
             ' bits 7 to 5 and replaces bits 4 to 0. Code 0F here lies outside the 00 to 0E run
             ' used by 100 to 3000 mA.
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HF
+            value_to_send = value_to_send Or ILIM25mAMask
         End If
 
         If value_to_send < 16 Then
@@ -222,7 +222,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
             ' Or 0 changes nothing; the mask alone sets code 00.
-            value_to_send = value_to_send Or &H0
+            value_to_send = value_to_send Or ILIM100mAMask
         End If
 
         If value_to_send < 16 Then
@@ -240,7 +240,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
             ' Codes step by one, from 00 at 100 mA to 0E at 3000 mA; this option is 01.
-            value_to_send = value_to_send Or &H1
+            value_to_send = value_to_send Or ILIM500mAMask
         End If
 
         If value_to_send < 16 Then
@@ -257,7 +257,7 @@ Partial Public Class D4155
         If radioW600mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H2
+            value_to_send = value_to_send Or ILIM600mAMask
         End If
 
         If value_to_send < 16 Then
@@ -274,7 +274,7 @@ Partial Public Class D4155
         If radioW700mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H3
+            value_to_send = value_to_send Or ILIM700mAMask
         End If
 
         If value_to_send < 16 Then
@@ -291,7 +291,7 @@ Partial Public Class D4155
         If radioW800mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H4
+            value_to_send = value_to_send Or ILIM800mAMask
         End If
 
         If value_to_send < 16 Then
@@ -308,7 +308,7 @@ Partial Public Class D4155
         If radioW900mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H5
+            value_to_send = value_to_send Or ILIM900mAMask
         End If
 
         If value_to_send < 16 Then
@@ -325,7 +325,7 @@ Partial Public Class D4155
         If radioW1000mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H6
+            value_to_send = value_to_send Or ILIM1000mAMask
         End If
 
         If value_to_send < 16 Then
@@ -342,7 +342,7 @@ Partial Public Class D4155
         If radioW1250mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H7
+            value_to_send = value_to_send Or ILIM1250mAMask
         End If
 
         If value_to_send < 16 Then
@@ -359,7 +359,7 @@ Partial Public Class D4155
         If radioW1500mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H8
+            value_to_send = value_to_send Or ILIM1500mAMask
         End If
 
         If value_to_send < 16 Then
@@ -376,7 +376,7 @@ Partial Public Class D4155
         If radioW1750mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &H9
+            value_to_send = value_to_send Or ILIM1750mAMask
         End If
 
         If value_to_send < 16 Then
@@ -393,7 +393,7 @@ Partial Public Class D4155
         If radioW2000mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HA
+            value_to_send = value_to_send Or ILIM2000mAMask
         End If
 
         If value_to_send < 16 Then
@@ -410,7 +410,7 @@ Partial Public Class D4155
         If radioW2250mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HB
+            value_to_send = value_to_send Or ILIM2250mAMask
         End If
 
         If value_to_send < 16 Then
@@ -428,7 +428,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
             ' These are the same codes (0C, 0D, 0E) as the USB limits in register 0.
-            value_to_send = value_to_send Or &HC
+            value_to_send = value_to_send Or ILIM2500mAMask
         End If
 
         If value_to_send < 16 Then
@@ -445,7 +445,7 @@ Partial Public Class D4155
         If radioW2750mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HD
+            value_to_send = value_to_send Or ILIM2750mAMask
         End If
 
         If value_to_send < 16 Then
@@ -462,7 +462,7 @@ Partial Public Class D4155
         If radioW3000mA.Checked = True Then
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
-            value_to_send = value_to_send Or &HE
+            value_to_send = value_to_send Or ILIM3000mAMask
         End If
 
         If value_to_send < 16 Then
@@ -480,7 +480,7 @@ Partial Public Class D4155
             value_to_send = Val("&h" & textboxSubaddress1.Text)
             value_to_send = value_to_send And &HE0
             ' As in register 0, code 1F fills the whole five-bit field.
-            value_to_send = value_to_send Or &H1F
+            value_to_send = value_to_send Or ILIMCLPROG1Mask
         End If
 
         If value_to_send < 16 Then
@@ -499,7 +499,7 @@ Partial Public Class D4155
             ' Bits 7 to 4 hold the charge-current code. F0 sets all four bits, so no mask is
             ' needed, and bits 3 to 0 (float voltage and CXSET) pass through. Example: 25 becomes
             ' F5.
-            value_to_send = value_to_send Or &HF0
+            value_to_send = value_to_send Or ICHARGEMask
         End If
 
         If value_to_send < 16 Then
@@ -519,7 +519,7 @@ Partial Public Class D4155
             ' nibble. Codes step down by 10, from E0 here to 10 for radioIcharge1250 and 00 for
             ' radioIcharge0000. Example: 3A And 0F gives 0A, then Or E0 gives EA.
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &HE0
+            value_to_send = value_to_send Or ICHARGE9375Mask
         End If
 
         If value_to_send < 16 Then
@@ -536,7 +536,7 @@ Partial Public Class D4155
         If radioIcharge8750.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &HD0
+            value_to_send = value_to_send Or ICHARGE8750Mask
         End If
 
         If value_to_send < 16 Then
@@ -553,7 +553,7 @@ Partial Public Class D4155
         If radioIcharge8125.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &HC0
+            value_to_send = value_to_send Or ICHARGE8125Mask
         End If
 
         If value_to_send < 16 Then
@@ -570,7 +570,7 @@ Partial Public Class D4155
         If radioIcharge7500.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &HB0
+            value_to_send = value_to_send Or ICHARGE7500Mask
         End If
 
         If value_to_send < 16 Then
@@ -587,7 +587,7 @@ Partial Public Class D4155
         If radioIcharge6875.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &HA0
+            value_to_send = value_to_send Or ICHARGE6875Mask
         End If
 
         If value_to_send < 16 Then
@@ -604,7 +604,7 @@ Partial Public Class D4155
         If radioIcharge6250.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H90
+            value_to_send = value_to_send Or ICHARGE6250Mask
         End If
 
         If value_to_send < 16 Then
@@ -621,7 +621,7 @@ Partial Public Class D4155
         If radioIcharge5625.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H80
+            value_to_send = value_to_send Or ICHARGE5625Mask
         End If
 
         If value_to_send < 16 Then
@@ -638,7 +638,7 @@ Partial Public Class D4155
         If radioIcharge5000.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H70
+            value_to_send = value_to_send Or ICHARGE5000Mask
         End If
 
         If value_to_send < 16 Then
@@ -655,7 +655,7 @@ Partial Public Class D4155
         If radioIcharge4375.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H60
+            value_to_send = value_to_send Or ICHARGE4375Mask
         End If
 
         If value_to_send < 16 Then
@@ -672,7 +672,7 @@ Partial Public Class D4155
         If radioIcharge3750.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H50
+            value_to_send = value_to_send Or ICHARGE3750Mask
         End If
 
         If value_to_send < 16 Then
@@ -689,7 +689,7 @@ Partial Public Class D4155
         If radioIcharge3125.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H40
+            value_to_send = value_to_send Or ICHARGE3125Mask
         End If
 
         If value_to_send < 16 Then
@@ -706,7 +706,7 @@ Partial Public Class D4155
         If radioIcharge2500.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H30
+            value_to_send = value_to_send Or ICHARGE2500Mask
         End If
 
         If value_to_send < 16 Then
@@ -723,7 +723,7 @@ Partial Public Class D4155
         If radioIcharge1875.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H20
+            value_to_send = value_to_send Or ICHARGE1875Mask
         End If
 
         If value_to_send < 16 Then
@@ -740,7 +740,7 @@ Partial Public Class D4155
         If radioIcharge1250.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF
-            value_to_send = value_to_send Or &H10
+            value_to_send = value_to_send Or ICHARGE1250Mask
         End If
 
         If value_to_send < 16 Then
@@ -776,7 +776,7 @@ Partial Public Class D4155
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             ' Bits 3 and 2 hold the float-voltage code: 420 is 11 (0C), 415 is 10 (08), 410 is 01
             ' (04), 405 is 00. Code 0C sets both bits, so no mask is needed here.
-            value_to_send = value_to_send Or &HC
+            value_to_send = value_to_send Or VfloatMask
         End If
 
         If value_to_send < 16 Then
@@ -795,7 +795,7 @@ Partial Public Class D4155
             ' F3 clears only bits 3 and 2 and keeps charge current and CXSET. Example: 3F And F3
             ' gives 33, then Or 08 gives 3B.
             value_to_send = value_to_send And &HF3
-            value_to_send = value_to_send Or &H8
+            value_to_send = value_to_send Or Vfloat415Mask
         End If
 
         If value_to_send < 16 Then
@@ -812,7 +812,7 @@ Partial Public Class D4155
         If radioVFLOAT410.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HF3
-            value_to_send = value_to_send Or &H4
+            value_to_send = value_to_send Or Vfloat410Mask
         End If
 
         If value_to_send < 16 Then
@@ -849,7 +849,7 @@ Partial Public Class D4155
             ' Bits 1 and 0 hold the CXSET code: 10 is 00, 20 is 01, 2 is 10, 5 is 11. FC clears
             ' just these two bits. Example: 3E And FC gives 3C, then Or 01 gives 3D.
             value_to_send = value_to_send And &HFC
-            value_to_send = value_to_send Or &H1
+            value_to_send = value_to_send Or CoverX20Mask
         End If
 
         If value_to_send < 16 Then
@@ -887,7 +887,7 @@ Partial Public Class D4155
         If radioCXSET5.Checked = True Then
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             ' Code 03 sets both bits, so no mask is needed first.
-            value_to_send = value_to_send Or &H3
+            value_to_send = value_to_send Or CoverXMask
         End If
 
         If value_to_send < 16 Then
@@ -907,7 +907,7 @@ Partial Public Class D4155
             value_to_send = Val("&H" & textboxSubaddress2.Text)
             value_to_send = value_to_send And &HFC
             ' Code 10 in bits 1 and 0 sets bit 1 and leaves bit 0 clear after the mask.
-            value_to_send = value_to_send Or &H2
+            value_to_send = value_to_send Or CoverX02Mask
         End If
 
         If value_to_send < 16 Then

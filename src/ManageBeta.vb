@@ -131,7 +131,7 @@ Partial Class ManageBeta
     Private Sub buttonSetDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSetDefault.Click
         ' Only fills the box; beta changes after OK or Apply validates it. 3590 lies inside 2000
         ' to 6000.
-        textboxbeta.Text = CStr(3590)
+        textboxbeta.Text = CStr(D4155.betadef)
         BetaChanged = True
     End Sub
 

@@ -51,23 +51,23 @@ Public Class ManageResistors
         ' The value is stored at once, before OK or Apply, and the flag makes the next OK or Apply
         ' refresh the main window. The baseline is not updated, so OK or Apply checks "1.21" again
         ' as a changed entry.
-        D4155.Rclprog1 = 1.21F
-        TextBox1.Text = (1.21F).ToString
+        D4155.Rclprog1 = Rclprog1def
+        TextBox1.Text = Rclprog1def.ToString
         ResistorsChanged = True
 
     End Sub
 
     Private Sub ButtonRclprog2Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRclprog2Default.Click
-        D4155.Rclprog2 = 1.21F
-        TextBox2.Text = (1.21F).ToString
+        D4155.Rclprog2 = Rclprog2def
+        TextBox2.Text = Rclprog2def.ToString
         ResistorsChanged = True
 
 
     End Sub
 
     Private Sub ButtonRprogDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRprogDefault.Click
-        D4155.Rprog = 0.499F
-        TextBox3.Text = (0.499F).ToString
+        D4155.Rprog = Rprogdef
+        TextBox3.Text = Rprogdef.ToString
         ResistorsChanged = True
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------------
