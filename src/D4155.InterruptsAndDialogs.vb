@@ -17,27 +17,27 @@ Partial Class D4155
     End Class
 
     Private Sub checkboxUSERFORCEOTG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUSERFORCEOTG.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
         If checkboxUSERFORCEOTG.Checked Then
             ' The box is parsed as hex. CByte raises an exception if the parsed value falls
             ' outside 0 to 255.
-            x = CByte(Val("&H" & textboxSubaddress6.Text))
+            value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
             ' Bit 1 (value 2) of subaddress 6 is forced on or off. 253 is 255 minus 2, so the
             ' other seven bits keep their values.
-            x = (x Or ForceOTGBoostMask)
+            value_to_send = (value_to_send Or ForceOTGBoostMask)
         Else
-            x = CByte(Val("&H" & textboxSubaddress6.Text))
-            x = (x And 253)
+            value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+            value_to_send = (value_to_send And 253)
         End If
 
         'check values
-        If (x < 16) Then
+        If (value_to_send < 16) Then
             ' Hex gives no leading zero, so values below 16 are padded to keep the box two digits
             ' wide; for example, 5 becomes "05".
-            textboxSubaddress6.Text = "0" & Hex(x)
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -49,20 +49,20 @@ Partial Class D4155
     ''' 128, which clears just that bit.
     ''' </summary>
     Private Sub checkboxUNMASKCHARGER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKCHARGER.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKCHARGER.Checked Then
-            x = (x Or ChargerInterruptMask)
+            value_to_send = (value_to_send Or ChargerInterruptMask)
         Else
-            x = (x And 127)
+            value_to_send = (value_to_send And 127)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -72,20 +72,20 @@ Partial Class D4155
     ''' Same pattern for bit 6 (64); 191 clears only that bit.
     ''' </summary>
     Private Sub checkboxUNMASKFAULTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKFAULTS.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKFAULTS.Checked Then
-            x = (x Or FaultsInterruptMask)
+            value_to_send = (value_to_send Or FaultsInterruptMask)
         Else
-            x = (x And 191)
+            value_to_send = (value_to_send And 191)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -95,20 +95,20 @@ Partial Class D4155
     ''' Same pattern for bit 5 (32); 223 clears only that bit.
     ''' </summary>
     Private Sub checkboxUNMASKEXTPOWER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKEXTPOWER.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKEXTPOWER.Checked Then
-            x = (x Or ExtpowerInterruptMask)
+            value_to_send = (value_to_send Or ExtpowerInterruptMask)
         Else
-            x = (x And 223)
+            value_to_send = (value_to_send And 223)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -118,20 +118,20 @@ Partial Class D4155
     ''' Same pattern for bit 4 (16); 239 clears only that bit.
     ''' </summary>
     Private Sub checkboxUNMASKOTG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKOTG.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKOTG.Checked Then
-            x = (x Or OTGInterruptMask)
+            value_to_send = (value_to_send Or OTGInterruptMask)
         Else
-            x = (x And 239)
+            value_to_send = (value_to_send And 239)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -141,20 +141,20 @@ Partial Class D4155
     ''' Same pattern for bit 3 (8); 247 clears only that bit.
     ''' </summary>
     Private Sub checkboxUNMASKATILIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKATILIM.Click
-        Dim x As Byte
+        Dim value_to_send As Byte
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKATILIM.Checked Then
-            x = (x Or AtILIMInterruptMask)
+            value_to_send = (value_to_send Or AtILIMInterruptMask)
         Else
-            x = (x And 247)
+            value_to_send = (value_to_send And 247)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values
@@ -166,20 +166,20 @@ Partial Class D4155
     ''' handlers.
     ''' </summary>
     Private Sub checkboxUNMASKINPUTUVCL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKINPUTUVCL.Click
-        Dim x As Byte 'OBDEREN4155 interrupt mask reg
+        Dim value_to_send As Byte 'OBDEREN4155 interrupt mask reg
 
-        x = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
         If checkboxUNMASKINPUTUVCL.Checked Then
-            x = (x Or InputUVCLInterruptMask)
+            value_to_send = (value_to_send Or InputUVCLInterruptMask)
         Else
-            x = (x And 251)
+            value_to_send = (value_to_send And 251)
         End If
 
         'check values
-        If (x < 16) Then
-            textboxSubaddress6.Text = "0" & Hex(x)
+        If (value_to_send < 16) Then
+            textboxSubaddress6.Text = "0" & Hex(value_to_send)
         Else
-            textboxSubaddress6.Text = Hex(x)
+            textboxSubaddress6.Text = Hex(value_to_send)
         End If
 
         'debug text box & variables to values

@@ -63,8 +63,8 @@ Partial Public Class D4155
     Private Sub Readall()
         Dim counter As Integer
         Dim msgboxresult As DialogResult
-        Dim readstatusfailed As Boolean
-        readstatusfailed = False
+        Dim readsucceeded As Boolean
+        readsucceeded = False
         ' Kept off while reading, so the timer handler cannot send commands while a message box
         ' here is open and pumping messages.
         Timer1.Enabled = False 'turn off the monitoring timer
@@ -78,10 +78,9 @@ Partial Public Class D4155
         DC590B.FTDIsend("sS12S04sS13Q")
         DC590B.FTDIsend("sS12S05sS13Q")
         DC590B.FTDIsend("sS12S06sS13Qp")
-        ' Despite its name, True here means the read succeeded; the text boxes are filled only
-        ' while it stays True.
+        ' The text boxes are filled only while it stays True.
         If (DC590B.FTDIreceive(14) = "Read success") Then
-            readstatusfailed = True
+            readsucceeded = True
         End If
         ' Scans all 14 received characters for the "X" and "N" markers; Cancel ends the program,
         ' while Retry only clears the flag, leaving the text boxes unchanged.
@@ -91,7 +90,7 @@ Partial Public Class D4155
                 If (msgboxresult = DialogResult.Cancel) Then
                     End
                 ElseIf (msgboxresult = DialogResult.Retry) Then
-                    readstatusfailed = False
+                    readsucceeded = False
                     Exit For
                 End If
             ElseIf (Mid(DC590B.strReadBuffer, counter, 1) = "N") Then
@@ -99,13 +98,13 @@ Partial Public Class D4155
                 If (msgboxresult = DialogResult.Cancel) Then
                     End
                 ElseIf (msgboxresult = DialogResult.Retry) Then
-                    readstatusfailed = False
+                    readsucceeded = False
                     Exit For
                 End If
             End If
         Next counter
 
-        If (readstatusfailed) Then
+        If (readsucceeded) Then
             ' The buffer holds seven registers of two hex digits each; register n starts at
             ' character 2n+1, e.g. register 3 at 7.
             textboxSubaddress0.Text = Strings.Left(DC590B.strReadBuffer, 2)

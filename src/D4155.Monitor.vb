@@ -8,7 +8,7 @@ Partial Public Class D4155
     ''' </summary>
     Private Sub Updateknobs() 'updates GUI knobs to reflect the IC 
         Dim TempByte As Byte
-        Dim TempInt As Byte
+        Dim RegisterByte As Byte
         'Registers are all updated here
 
         TempByte = Val("&H" & textboxSubaddress0.Text)
@@ -318,12 +318,12 @@ Partial Public Class D4155
             TextBox1.Text = "NTC Critically Hot"
         End If
 
-        ' TempInt is a Byte; here it holds register 4.
-        TempInt = Val("&H" & textboxSubaddress4.Text)
+        ' RegisterByte now holds register 4.
+        RegisterByte = Val("&H" & textboxSubaddress4.Text)
 
         ' For these three availability bits a set bit is green. For the fault bits below a set bit
         ' is red.
-        If (TempInt And EXTPWRGDMask) = EXTPWRGDMask Then
+        If (RegisterByte And EXTPWRGDMask) = EXTPWRGDMask Then
             checkboxEXTPWRGD.Checked = True
             checkboxEXTPWRGD.BackColor = Color.Green
             checkboxEXTPWRGD.Text = "External Power Available"
@@ -332,7 +332,7 @@ Partial Public Class D4155
             checkboxEXTPWRGD.BackColor = Color.Red
             checkboxEXTPWRGD.Text = "External Power Not Available"
         End If
-        If (TempInt And USBSENSGDMask) = USBSENSGDMask Then
+        If (RegisterByte And USBSENSGDMask) = USBSENSGDMask Then
             checkboxUSBSENSGD.Checked = True
             checkboxUSBSENSGD.BackColor = Color.Green
             checkboxUSBSENSGD.Text = "USB Input Power Available"
@@ -341,7 +341,7 @@ Partial Public Class D4155
             checkboxUSBSENSGD.BackColor = Color.Red
             checkboxUSBSENSGD.Text = "USB Input Power Not Available"
         End If
-        If (TempInt And WALLSENSGDMask) = WALLSENSGDMask Then
+        If (RegisterByte And WALLSENSGDMask) = WALLSENSGDMask Then
             checkboxWALLSENSGD.Checked = True
             checkboxWALLSENSGD.BackColor = Color.Green
             checkboxWALLSENSGD.Text = "WALL Power Available"
@@ -351,7 +351,7 @@ Partial Public Class D4155
             checkboxWALLSENSGD.Text = "WALL Power Not Available"
         End If
 
-        If (TempInt And AtILIMMask) = AtILIMMask Then
+        If (RegisterByte And AtILIMMask) = AtILIMMask Then
             checkboxATILIM.Checked = True
             checkboxATILIM.BackColor = Color.Red
             checkboxATILIM.Text = "Input Current Limit Detected"
@@ -360,7 +360,7 @@ Partial Public Class D4155
             checkboxATILIM.BackColor = Color.Green
             checkboxATILIM.Text = "Input Current Limit Not Detected"
         End If
-        If (TempInt And AtUVCLMask) = AtUVCLMask Then
+        If (RegisterByte And AtUVCLMask) = AtUVCLMask Then
             checkboxINPUTUVCLACTIVE.Checked = True
             checkboxINPUTUVCLACTIVE.BackColor = Color.Red
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Detected"
@@ -369,7 +369,7 @@ Partial Public Class D4155
             checkboxINPUTUVCLACTIVE.BackColor = Color.Green
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Not Detected"
         End If
-        If (TempInt And OVPActiveMask) = OVPActiveMask Then
+        If (RegisterByte And OVPActiveMask) = OVPActiveMask Then
             checkboxOVPACTIVE.Checked = True
             checkboxOVPACTIVE.BackColor = Color.Red
             checkboxOVPACTIVE.Text = "Input OverVoltage Detected"
@@ -378,7 +378,7 @@ Partial Public Class D4155
             checkboxOVPACTIVE.BackColor = Color.Green
             checkboxOVPACTIVE.Text = "Input OverVoltage Not Detected"
         End If
-        If (TempInt And OTGFaultMask) = OTGFaultMask Then
+        If (RegisterByte And OTGFaultMask) = OTGFaultMask Then
             checkboxOTGFAULT.Checked = True
             checkboxOTGFAULT.BackColor = Color.Red
             checkboxOTGFAULT.Text = "OTG Boost Regulator Fault Detected"
@@ -391,7 +391,7 @@ Partial Public Class D4155
             checkboxOTGFAULT.BackColor = Color.Yellow
             checkboxOTGFAULT.Text = "OTG Regulator Not On"
         End If
-        If (TempInt And BadCellMask) = BadCellMask Then
+        If (RegisterByte And BadCellMask) = BadCellMask Then
             checkboxBADCELL.Checked = True
             checkboxBADCELL.BackColor = Color.Red
             checkboxBADCELL.Text = "Bad Battery Cell Detected"
@@ -402,62 +402,62 @@ Partial Public Class D4155
         End If
 
 
-        TempInt = Val("&H" & textboxSubaddress5.Text)
+        RegisterByte = Val("&H" & textboxSubaddress5.Text)
         ' The shift drops bit 0, leaving a code of 0 to 127 for the conversion below.
-        TempInt = TempInt >> 1
-        Dim TempInt2 As Single
+        RegisterByte = RegisterByte >> 1
+        Dim Temperature As Single
         ' Beta thermistor equation in kelvin, with the divider fraction f = Kspan*code + Koffset
         ' giving the ratio f/(1-f) inside the log. At f = 0.5 the log term is 0 and the result is
         ' exactly T0. f must stay strictly between 0 and 1, or the log argument is not positive
         ' and finite and the displayed value is meaningless.
-        TempInt2 = beta / (Math.Log((Kspan * TempInt + Koffset) / (1.0F - Kspan * TempInt - Koffset)) + beta / T0)
+        Temperature = beta / (Math.Log((Kspan * RegisterByte + Koffset) / (1.0F - Kspan * RegisterByte - Koffset)) + beta / T0)
         ' Kelvin to °C, rounded to one decimal place.
-        TempInt2 = Math.Round(TempInt2 - 273.15F, 1)
-        TextBox9.Text = TempInt2.ToString
+        Temperature = Math.Round(Temperature - 273.15F, 1)
+        TextBox9.Text = Temperature.ToString
 
 
-        TempInt = Val("&H" & textboxSubaddress6.Text)
+        RegisterByte = Val("&H" & textboxSubaddress6.Text)
 
         ' Bits 7..1 of register 6 map to checkboxes; bit 0 has no control here.
-        If (TempInt And ChargerInterruptMask) = ChargerInterruptMask Then
+        If (RegisterByte And ChargerInterruptMask) = ChargerInterruptMask Then
             checkboxUNMASKCHARGER.Checked = True
         Else
             checkboxUNMASKCHARGER.Checked = False
         End If
-        If (TempInt And FaultsInterruptMask) = FaultsInterruptMask Then
+        If (RegisterByte And FaultsInterruptMask) = FaultsInterruptMask Then
             checkboxUNMASKFAULTS.Checked = True
         Else
             checkboxUNMASKFAULTS.Checked = False
         End If
-        If (TempInt And ExtpowerInterruptMask) = ExtpowerInterruptMask Then
+        If (RegisterByte And ExtpowerInterruptMask) = ExtpowerInterruptMask Then
             checkboxUNMASKEXTPOWER.Checked = True
         Else
             checkboxUNMASKEXTPOWER.Checked = False
         End If
-        If (TempInt And OTGInterruptMask) = OTGInterruptMask Then
+        If (RegisterByte And OTGInterruptMask) = OTGInterruptMask Then
             checkboxUNMASKOTG.Checked = True
         Else
             checkboxUNMASKOTG.Checked = False
         End If
-        If (TempInt And AtILIMInterruptMask) = AtILIMInterruptMask Then
+        If (RegisterByte And AtILIMInterruptMask) = AtILIMInterruptMask Then
             checkboxUNMASKATILIM.Checked = True
         Else
             checkboxUNMASKATILIM.Checked = False
         End If
-        If (TempInt And InputUVCLInterruptMask) = InputUVCLInterruptMask Then
+        If (RegisterByte And InputUVCLInterruptMask) = InputUVCLInterruptMask Then
             checkboxUNMASKINPUTUVCL.Checked = True
         Else
             checkboxUNMASKINPUTUVCL.Checked = False
         End If
-        If (TempInt And ForceOTGBoostMask) = ForceOTGBoostMask Then
+        If (RegisterByte And ForceOTGBoostMask) = ForceOTGBoostMask Then
             checkboxUSERFORCEOTG.Checked = True
         Else
             checkboxUSERFORCEOTG.Checked = False
         End If
 
         ' Register 3 is read again because TempByte was shifted down to the status code and
-        ' TempInt now holds register 6.
-        TempInt = Val("&H" & textboxSubaddress3.Text)
+        ' RegisterByte now holds register 6.
+        RegisterByte = Val("&H" & textboxSubaddress3.Text)
         ' Charging counts only with a nonzero charge current and external power good. It also
         ' needs an input whose own limit (U radios for USB, W radios for WALL) is not the 25mA
         ' setting. The selected input counts when present; the other input counts only when the
@@ -473,7 +473,7 @@ Partial Public Class D4155
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = Color.Yellow
             checkboxLOWBAT.Text = "Low Battery Detect Not Valid"
-        ElseIf (TempInt And LowBatMask) = LowBatMask Then
+        ElseIf (RegisterByte And LowBatMask) = LowBatMask Then
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = Color.Red
             checkboxLOWBAT.Text = "Low Battery Detected"

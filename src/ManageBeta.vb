@@ -29,13 +29,13 @@ Partial Class ManageBeta
     Private Function CheckNumber(ByVal InputString As String, ByVal Checkstring As String) As Integer
         Dim IsNumTmp As Boolean
         Dim CharCtr As Integer
-        Dim TempString As Integer
+        Dim CheckCtr As Integer
 
         'for each character in InputString, see if it's in Checkstring
         For CharCtr = 1 To Len(InputString)
             IsNumTmp = False
-            For TempString = 1 To Len(Checkstring)
-                If (Mid(InputString, CharCtr, 1) = Mid(Checkstring, TempString, 1)) Then
+            For CheckCtr = 1 To Len(Checkstring)
+                If (Mid(InputString, CharCtr, 1) = Mid(Checkstring, CheckCtr, 1)) Then
                     IsNumTmp = True
                     Exit For
                 End If

@@ -112,20 +112,20 @@ Public Class ManageResistors
     'function to check which values were changed and if the input is valid
     Private Sub buttonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonOK.Click
 
-        Dim tmp As Integer = 0
+        Dim NumCheck As Integer = 0
 
         If Not (TextBox1.Text = oldrclprog1) Then
             ' The result is 0 when every character is valid; otherwise it is the 1-based position
             ' of the first invalid one.
-            tmp = CheckNumber(TextBox1.Text, Numbers)
+            NumCheck = CheckNumber(TextBox1.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox1.Focus()
                 TextBox1.SelectionLength = 1
-                TextBox1.SelectionStart = tmp - 1
-                ' Mid is 1-based, so tmp picks the offending character directly. Example: for
-                ' "1a5", tmp = 2 and the message shows 'a'.
-                MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox1.SelectionStart = NumCheck - 1
+                ' Mid is 1-based, so NumCheck picks the offending character directly. Example: for
+                ' "1a5", NumCheck = 2 and the message shows 'a'.
+                MsgBox("'" & Mid(TextBox1.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox1.Text) < Minrclprog1) Then
                 TextBox1.Text = (Minrclprog1).ToString
@@ -145,13 +145,13 @@ Public Class ManageResistors
         '-----------------------------------------------
         '-----------------------------------------------
         If Not (TextBox2.Text = oldrclprog2) Then
-            tmp = CheckNumber(TextBox2.Text, Numbers)
+            NumCheck = CheckNumber(TextBox2.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox2.Focus()
                 TextBox2.SelectionLength = 1
-                TextBox2.SelectionStart = tmp - 1
-                MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox2.SelectionStart = NumCheck - 1
+                MsgBox("'" & Mid(TextBox2.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
                 TextBox2.Text = (Minrclprog2).ToString
@@ -168,13 +168,13 @@ Public Class ManageResistors
         '-----------------------------------------------
         '-----------------------------------------------
         If Not (TextBox3.Text = oldrprog) Then
-            tmp = CheckNumber(TextBox3.Text, Numbers)
+            NumCheck = CheckNumber(TextBox3.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox3.Focus()
                 TextBox3.SelectionLength = 1
-                TextBox3.SelectionStart = tmp - 1
-                MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox3.SelectionStart = NumCheck - 1
+                MsgBox("'" & Mid(TextBox3.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox3.Text) < Minrprog) Then
                 TextBox3.Text = (Minrprog).ToString
@@ -234,17 +234,17 @@ Public Class ManageResistors
     ''' </summary>
     Private Sub buttonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonApply.Click
 
-        Dim tmp As Integer = 0
+        Dim NumCheck As Integer = 0
         '-----------------------------------------------
         '-----------------------------------------------
         If Not (TextBox1.Text = oldrclprog1) Then
-            tmp = CheckNumber(TextBox1.Text, Numbers)
+            NumCheck = CheckNumber(TextBox1.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox1.Focus()
                 TextBox1.SelectionLength = 1
-                TextBox1.SelectionStart = tmp - 1
-                MsgBox("'" & Mid(TextBox1.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox1.SelectionStart = NumCheck - 1
+                MsgBox("'" & Mid(TextBox1.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox1.Text) < Minrclprog1) Then
                 TextBox1.Text = (Minrclprog1).ToString
@@ -261,13 +261,13 @@ Public Class ManageResistors
         '-----------------------------------------------
         '-----------------------------------------------
         If Not (TextBox2.Text = oldrclprog2) Then
-            tmp = CheckNumber(TextBox2.Text, Numbers)
+            NumCheck = CheckNumber(TextBox2.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox2.Focus()
                 TextBox2.SelectionLength = 1
-                TextBox2.SelectionStart = tmp - 1
-                MsgBox("'" & Mid(TextBox2.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox2.SelectionStart = NumCheck - 1
+                MsgBox("'" & Mid(TextBox2.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox2.Text) < Minrclprog2) Then
                 TextBox2.Text = (Minrclprog2).ToString
@@ -284,13 +284,13 @@ Public Class ManageResistors
         '-----------------------------------------------
         '-----------------------------------------------
         If Not (TextBox3.Text = oldrprog) Then
-            tmp = CheckNumber(TextBox3.Text, Numbers)
+            NumCheck = CheckNumber(TextBox3.Text, Numbers)
             '--------------------input string contains invalid characters
-            If (0 <> tmp) Then
+            If (0 <> NumCheck) Then
                 TextBox3.Focus()
                 TextBox3.SelectionLength = 1
-                TextBox3.SelectionStart = tmp - 1
-                MsgBox("'" & Mid(TextBox3.Text, tmp, 1) & "' is not a valid numeric character", Title:="Warning")
+                TextBox3.SelectionStart = NumCheck - 1
+                MsgBox("'" & Mid(TextBox3.Text, NumCheck, 1) & "' is not a valid numeric character", Title:="Warning")
                 '--------------------input string too small
             ElseIf (Val(TextBox3.Text) < Minrprog) Then
                 TextBox3.Text = (Minrprog).ToString
