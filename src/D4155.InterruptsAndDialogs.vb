@@ -20,14 +20,14 @@ Partial Class D4155
         Dim value_to_send As Byte
 
         If checkboxUSERFORCEOTG.Checked Then
-            ' The box is parsed as hex. CByte raises an exception if the parsed value falls
-            ' outside 0 to 255.
-            value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+            ' The box is parsed as hex. The conversion to Byte raises an exception if the parsed
+            ' value falls outside 0 to 255.
+            value_to_send = Val("&H" & textboxSubaddress6.Text)
             ' Bit 1 (value 2) of subaddress 6 is forced on or off. 253 is 255 minus 2, so the
             ' other seven bits keep their values.
             value_to_send = (value_to_send Or ForceOTGBoostMask)
         Else
-            value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+            value_to_send = Val("&H" & textboxSubaddress6.Text)
             value_to_send = (value_to_send And 253)
         End If
 
@@ -51,7 +51,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKCHARGER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKCHARGER.Click
         Dim value_to_send As Byte
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKCHARGER.Checked Then
             value_to_send = (value_to_send Or ChargerInterruptMask)
         Else
@@ -74,7 +74,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKFAULTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKFAULTS.Click
         Dim value_to_send As Byte
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKFAULTS.Checked Then
             value_to_send = (value_to_send Or FaultsInterruptMask)
         Else
@@ -97,7 +97,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKEXTPOWER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKEXTPOWER.Click
         Dim value_to_send As Byte
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKEXTPOWER.Checked Then
             value_to_send = (value_to_send Or ExtpowerInterruptMask)
         Else
@@ -120,7 +120,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKOTG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKOTG.Click
         Dim value_to_send As Byte
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKOTG.Checked Then
             value_to_send = (value_to_send Or OTGInterruptMask)
         Else
@@ -143,7 +143,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKATILIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKATILIM.Click
         Dim value_to_send As Byte
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKATILIM.Checked Then
             value_to_send = (value_to_send Or AtILIMInterruptMask)
         Else
@@ -168,7 +168,7 @@ Partial Class D4155
     Private Sub checkboxUNMASKINPUTUVCL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxUNMASKINPUTUVCL.Click
         Dim value_to_send As Byte 'OBDEREN4155 interrupt mask reg
 
-        value_to_send = CByte(Val("&H" & textboxSubaddress6.Text))
+        value_to_send = Val("&H" & textboxSubaddress6.Text)
         If checkboxUNMASKINPUTUVCL.Checked Then
             value_to_send = (value_to_send Or InputUVCLInterruptMask)
         Else

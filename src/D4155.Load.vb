@@ -5,13 +5,12 @@ Partial Public Class D4155
     Inherits System.Windows.Forms.Form
 
     Public Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim msgboxresult As DialogResult
         Dim PRIOR_SETUP As Byte
         Dim CHARGER_ENABLED As Byte
 
         ' End stops the program at once, before any other setup is done.
         If (DC590B.FTDIopenbyname("USB SERIAL CONTROLLER") = "Open failed") Then
-            msgboxresult = MessageBox.Show("OBDEREN4155 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show("OBDEREN4155 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End
         End If
 
@@ -39,7 +38,7 @@ Partial Public Class D4155
         End If
         DC590B.FTDIsend("MI")
         If (File.Exists("OBDEREN4155Data.dat")) Then
-            Dim pd As New OBDEREN4155PersistentData()
+            Dim pd As OBDEREN4155PersistentData
             ' This is a relative path, found in the current working directory.
             ' Using closes the file also when Deserialize throws on a corrupt file.
             Using fs As Stream = New FileStream("OBDEREN4155Data.dat", FileMode.Open)

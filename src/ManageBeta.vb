@@ -135,8 +135,4 @@ Partial Class ManageBeta
         BetaChanged = True
     End Sub
 
-    Public Sub ManageBeta_UnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
-
-    End Sub
-
 End Class

@@ -1,4 +1,3 @@
-Imports System.Math
 Imports TellaLix.DemoBoards.DC1674AA.D4155
 
 
@@ -80,7 +79,6 @@ Public Class ManageResistors
         Dim i As Integer = 1
         Dim j As Integer = 1
         Dim ValidNumber As Boolean
-        Dim k As Integer = 1
 
         '-----------------------------------Check all input digits
         For i = 1 To Len(InputString)
@@ -135,8 +133,8 @@ Public Class ManageResistors
                 TextBox1.Text = (Maxrclprog1).ToString
                 TextBox1.Focus()
             Else  'if no problem occurs
-                ' Val returns a Double, and CSng narrows it to the Single stored for the board.
-                D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+                ' Val returns a Double, narrowed to the Single stored for the board.
+                D4155.Rclprog1 = Val(TextBox1.Text)
                 ResistorsChanged = True
                 oldrclprog1 = TextBox1.Text
             End If
@@ -160,7 +158,7 @@ Public Class ManageResistors
                 TextBox2.Text = (Maxrclprog2).ToString
                 TextBox2.Focus()
             Else  'if no problem occurs
-                D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+                D4155.Rclprog2 = Val(TextBox2.Text)
                 ResistorsChanged = True
                 oldrclprog2 = TextBox2.Text
             End If
@@ -183,7 +181,7 @@ Public Class ManageResistors
                 TextBox3.Text = (Maxrprog).ToString
                 TextBox3.Focus()
             Else  'if no problem occurs
-                D4155.Rprog = CSng(Val(TextBox3.Text))
+                D4155.Rprog = Val(TextBox3.Text)
                 ResistorsChanged = True
                 oldrprog = TextBox3.Text
             End If
@@ -191,7 +189,7 @@ Public Class ManageResistors
 
         If ResistorsChanged Then
             ' The readouts are refreshed only when at least one value was actually stored.
-            DC1674AA.D4155.updatecurrentlabels()
+            D4155.updatecurrentlabels()
         End If
         '--------------------reset change state
         ResistorsChanged = False
@@ -210,15 +208,15 @@ Public Class ManageResistors
         ' undone too.
         If D4155.Rclprog1 <> Val(TextBox1.Text) Then
             TextBox1.Text = oldrclprog1
-            D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+            D4155.Rclprog1 = Val(TextBox1.Text)
         End If
         If D4155.Rclprog2 <> Val(TextBox2.Text) Then
             TextBox2.Text = oldrclprog2
-            D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+            D4155.Rclprog2 = Val(TextBox2.Text)
         End If
         If D4155.Rprog <> Val(TextBox3.Text) Then
             TextBox3.Text = oldrprog
-            D4155.Rprog = CSng(Val(TextBox3.Text))
+            D4155.Rprog = Val(TextBox3.Text)
         End If
 
         '--------------------reset change state
@@ -253,7 +251,7 @@ Public Class ManageResistors
                 TextBox1.Text = (Maxrclprog1).ToString
                 TextBox1.Focus()
             Else  'if no problem occurs
-                D4155.Rclprog1 = CSng(Val(TextBox1.Text))
+                D4155.Rclprog1 = Val(TextBox1.Text)
                 ResistorsChanged = True
                 oldrclprog1 = TextBox1.Text
             End If
@@ -276,7 +274,7 @@ Public Class ManageResistors
                 TextBox2.Text = (Maxrclprog2).ToString
                 TextBox2.Focus()
             Else  'if no problem occurs
-                D4155.Rclprog2 = CSng(Val(TextBox2.Text))
+                D4155.Rclprog2 = Val(TextBox2.Text)
                 ResistorsChanged = True
                 oldrclprog2 = TextBox2.Text
             End If
@@ -299,22 +297,18 @@ Public Class ManageResistors
                 TextBox3.Text = (Maxrprog).ToString
                 TextBox3.Focus()
             Else  'if no problem occurs
-                D4155.Rprog = CSng(Val(TextBox3.Text))
+                D4155.Rprog = Val(TextBox3.Text)
                 ResistorsChanged = True
                 oldrprog = TextBox3.Text
             End If
         End If
 
         If ResistorsChanged Then
-            DC1674AA.D4155.updatecurrentlabels()
+            D4155.updatecurrentlabels()
         End If
 
         '--------------------reset change state
         ResistorsChanged = False
-    End Sub
-
-    Private Sub ManageResistors_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-
     End Sub
 
 End Class
