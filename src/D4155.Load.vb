@@ -77,7 +77,7 @@ Partial Public Class D4155
         DC590B.FTDIsend("sS12S04sS13Q")
         DC590B.FTDIsend("sS12S05sS13Q")
         DC590B.FTDIsend("sS12S06sS13Qp")
-        ' The text boxes are filled only while it stays True.
+        ' The text boxes are filled only while readsucceeded stays True.
         If (DC590B.FTDIreceive(14) = "Read success") Then
             readsucceeded = True
         End If
